@@ -1,0 +1,349 @@
+Imports System.IO               '读写文件必选
+Imports System.IO.Ports         '虚拟串口必选
+Imports System.Globalization    '清除可显示的光标时必选
+Imports System.Net              'IP寻址必选
+Imports System.Net.Sockets      'UDP必选
+
+Partial Public Class sendAutoParity
+    Inherits System.Windows.Forms.Form
+
+#Region "声明部分"
+#End Region
+
+#Region "控件"
+    Private WithEvents MySerialPorts As System.IO.Ports.SerialPort
+#End Region
+
+#Region "处理串口读到的数据"
+    Public Sub MyStringProcessing(ByVal strData As String, ByVal strData2 As String)
+        Dim oldSelectionStart As UInteger
+        ' This is the length before the append. With SelectionLength it colours only the newly
+        ' added text blue and leaves earlier text as it was.
+        oldSelectionStart = txtDisplay.Text.Length
+
+        'UDP寻址总管室
+        If boolUdpConnectSuccess Then
+            clientListUpdate()
+        End If
+
+        Try
+            ' Display state is read from the pause button caption, so text is shown only while
+            ' that button still offers to pause.
+            If btnPauseDisplay.Text = "暂停显示" Then
+                '如果过滤框没有文字，则全部显示
+                If txtFilter.TextLength = 0 And udpIpportFilter = Nothing Then
+                    txtDisplay.AppendText(strDiaplayFormatRx(strDisplayDateTimeFormat) + strData)
+
+                    If My.Forms.txtDisplay2.boolHexAsciiBothDisplay = True Then
+                        My.Forms.txtDisplay2.TextBox1.AppendText(strDiaplayFormatRx(strDisplayDateTimeFormat) + strData2)
+                    End If
+
+                    If btnSave.Text = "停止保存" Then
+                        SaveDisplayDatas(strDiaplayFormatRx(strDisplayDateTimeFormat) + strData)
+                    End If
+
+                    txtDisplay.SelectionStart = oldSelectionStart
+                    txtDisplay.SelectionLength = txtDisplay.Text.Length - oldSelectionStart
+                    txtDisplay.SelectionColor = Color.Blue
+                Else
+                    '如果过滤框有文字，则只显示包含过滤内容的数据
+
+                    '保存textbox中原来的搜索字串
+                    Dim strTmp As String = txtFilter.Text
+
+                    'UDP寻址总管室
+                    If udpIpportFilter <> Nothing And txtFilter.Text.Length = 0 And chxOnlyDataDisplay.Checked = False Then
+                        ' The UDP address filter is loaded into txtFilter for this one chunk so it
+                        ' goes through the same text match. The user's own filter text is put back
+                        ' afterwards, and udpIpportFilter is cleared below so it never carries
+                        ' over to the next chunk.
+                        txtFilter.Text = udpIpportFilter
+                    End If
+
+                    ' Matching ignores case on both sides. Only chunks containing the filter text
+                    ' are shown, saved or copied to the second window.
+                    If strData.ToUpper().Contains(txtFilter.Text.ToUpper()) Then
+                        txtDisplay.AppendText(strDiaplayFormatRx(strDisplayDateTimeFormat) + strData)
+
+                        If My.Forms.txtDisplay2.boolHexAsciiBothDisplay = True Then
+                            My.Forms.txtDisplay2.TextBox1.AppendText(strDiaplayFormatRx(strDisplayDateTimeFormat) + strData2)
+                        End If
+
+
+                        If btnSave.Text = "停止保存" Then
+                            SaveDisplayDatas(strDiaplayFormatRx(strDisplayDateTimeFormat) + strData)
+                        End If
+
+                        txtDisplay.SelectionStart = oldSelectionStart
+                        txtDisplay.SelectionLength = txtDisplay.Text.Length - oldSelectionStart
+                        txtDisplay.SelectionColor = Color.Blue
+
+                        '同步高亮
+                        If chxSyncHighLight.Checked And Trim(txtFilter.Text) <> "" Then
+                            ' intAutoFind is kept between calls, so each call searches only the
+                            ' text past the last highlighted match instead of rescanning the whole
+                            ' box. It returns to 0 only when the display is auto-cleared.
+                            While intAutoFind < txtDisplay.Text.Length
+                                ' InStr counts from 1 and returns 0 when there is no match, so a
+                                ' hit on the very first character returns 1.
+                                intAutoFind = InStr(intAutoFind + 1, txtDisplay.Text.ToUpper(), txtFilter.Text.ToUpper)
+                                If intAutoFind > 0 Then
+                                    ' Convert the 1-based InStr result to the 0-based
+                                    ' SelectionStart.
+                                    txtDisplay.SelectionStart = intAutoFind - 1
+                                    txtDisplay.SelectionLength = txtFilter.Text.Length
+
+                                    txtDisplay.SelectionBackColor = Color.YellowGreen
+
+                                    intAutoFind = intAutoFind + txtFilter.Text.Length
+                                Else
+                                    ' With no further match, moving the position to the end ends
+                                    ' the loop and leaves the search parked there for the next
+                                    ' call.
+                                    intAutoFind = txtDisplay.Text.Length
+                                End If
+                            End While
+                        End If
+                    End If
+
+                    '还原
+                    txtFilter.Text = strTmp
+                End If
+
+            End If
+
+            '自动回显------------------------------------------------------------------
+            If My.Forms.autoReply.boolAutoReplyEnable = True Then
+                ' Auto-reply sits outside the pause and filter checks, so it answers every chunk
+                ' even while the display is paused or the chunk is filtered out.
+                Call autoReplyFunction(strData)
+            End If
+            '自动回显------------------------------------------------------------------
+
+            lblFrameCount.Text = uintReceiveFramesCount.ToString
+            lblBytesCount.Text = uintReceiveBytesCount.ToString
+
+            udpIpportFilter = Nothing
+
+            If lblServerStatus.ForeColor = Color.Red Then
+                lblServerStatus.ForeColor = Color.Orange
+            End If
+
+            If chxAutoClear.Checked Then
+                ' GetLineFromCharIndex gives the 0-based line of the last character, so the box is
+                ' cleared once it reaches 101 lines. Clearing is skipped while paused so frozen
+                ' text stays readable.
+                Dim countLine As Integer = txtDisplay.GetLineFromCharIndex(txtDisplay.Text.Length - 0)
+                If countLine >= 100 And btnPauseDisplay.Text = "暂停显示" Then
+                    intFindNext = 0
+                    ' Both search positions must return to 0 with the clear, or the next highlight
+                    ' search would start beyond the end of the shorter text.
+                    intAutoFind = 0
+                    txtDisplay.Clear()
+                    My.Forms.txtDisplay2.TextBox1.Clear()
+                End If
+            End If
+        Catch ex As Exception
+            ' Any error in display, saving or auto-reply is reported here, and the rest of this
+            ' chunk's handling, including the counter labels, is skipped.
+            MsgBox(ex.ToString)
+        End Try
+
+
+    End Sub
+
+
+    Private Sub SaveDisplayDatas(ByVal str As String)
+        Try
+            ' The file is opened in append mode and closed for every line, so each call adds one
+            ' line after what is already there. A missing file is created, and a failure only
+            ' shows a message.
+            Dim myStreamWriter As New System.IO.StreamWriter(txtDisplaySavePath.Text, True)
+            myStreamWriter.WriteLine(str)
+            myStreamWriter.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+
+#End Region
+
+#Region "打开串口时颜色的变化"
+    Private Sub OpenStatusDisplay()
+        lblComStatus.ForeColor = Color.Orange
+        btnOpenSerialPort.Text = "关闭串口"
+        btnOpenSerialPort.ForeColor = Color.White
+        btnPauseDisplay.BackColor = Color.Gold
+        btnOpenSerialPort.BackColor = Color.Green
+    End Sub
+    Private Sub CloseStatusDisplay()
+        lblComStatus.ForeColor = Color.Black
+        btnOpenSerialPort.Text = "打开串口"
+        btnOpenSerialPort.ForeColor = Color.Black
+        btnPauseDisplay.BackColor = Color.WhiteSmoke
+        btnOpenSerialPort.BackColor = Color.WhiteSmoke
+
+    End Sub
+#End Region
+
+#Region "一开始便初始化的参数---通过读取软件关闭前保存的串口配置信息"
+    Private Sub CommPortStup()
+
+        ' GetSetting returns strings from the registry section for this application. Boolean
+        ' defaults are passed as "True" or "False" and converted on assignment, so stored values
+        ' must stay in a form that converts to Boolean.
+        chxAutoClear.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxAutoClear", True)
+        chxHexSend1.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxHexSend1", True)
+        chxHexSend2.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxHexSend2", True)
+        chxHexSend3.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxHexSend3", True)
+
+
+        txtTimerSend1.Text = GetSetting("SerialPort1", "MySerialStartup", "txtTimerSend1", "1000")
+        txtTimerSend2.Text = GetSetting("SerialPort1", "MySerialStartup", "txtTimerSend2", "500")
+        txtTimerSend3.Text = GetSetting("SerialPort1", "MySerialStartup", "txtTimerSend3", "1000")
+
+        txtSendData1.Text = GetSetting("SerialPort1", "MySerialStartup", "txtSendData1", "")
+        txtSendData2.Text = GetSetting("SerialPort1", "MySerialStartup", "txtSendData2", "")
+        txtSendData3.Text = GetSetting("SerialPort1", "MySerialStartup", "txtSendData3", "")
+
+
+        txtDisplaySavePath.Text = GetSetting("SerialPort1", "MySerialStartup", "txtDisplaySavePath", "C:\Program Files\data.txt")
+
+
+        chxCloseDate.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxCloseDate", False)
+        chxCloseTime.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxCloseTime", False)
+        chxOnlyDataDisplay.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxOnlyDataDisplay", False)
+        chxSendDisplay.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxSendDisplay", False)
+
+
+        chxAutoCr.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxAutoCr", False)
+
+        '自动累加一-----------------------------------------------
+        rdbAddCycle1.Checked = GetSetting("SerialPort1", "MySerialStartup", "rdbAddCycle1", True)
+        rdbAddCycle2.Checked = GetSetting("SerialPort1", "MySerialStartup", "rdbAddCycle2", False)
+        rdbAddCycle3.Checked = GetSetting("SerialPort1", "MySerialStartup", "rdbAddCycle3", False)
+        rdbAddCycle4.Checked = GetSetting("SerialPort1", "MySerialStartup", "rdbAddCycle4", False)
+
+        '高低字节序
+        rabAutoAddLH.Checked = GetSetting("SerialPort1", "MySerialStartup", "rabAutoAddLH", True)
+        rabAutoAddHL.Checked = GetSetting("SerialPort1", "MySerialStartup", "rabAutoAddHL", False)
+
+        '累加位数，而非字节数
+        txtAutoAddByteNum1.Text = GetSetting("SerialPort1", "MySerialStartup", "txtAutoAddByteNum1", "1")
+        txtAutoAddByteNum2.Text = GetSetting("SerialPort1", "MySerialStartup", "txtAutoAddByteNum2", "1")
+        txtAutoAddByteNum3.Text = GetSetting("SerialPort1", "MySerialStartup", "txtAutoAddByteNum3", "1")
+
+        txtAutoAddValue1.Text = GetSetting("SerialPort1", "MySerialStartup", "txtAutoAddValue1", "1")
+        txtAutoAddValue2.Text = GetSetting("SerialPort1", "MySerialStartup", "txtAutoAddValue2", "1")
+        txtAutoAddValue3.Text = GetSetting("SerialPort1", "MySerialStartup", "txtAutoAddValue3", "1")
+        '自动累加一-----------------------------------------------
+
+        '偶校验-----------------------------------------------
+        rabtnParityLowByte.Checked = GetSetting("SerialPort1", "MySerialStartup", "rabtnParityLowByte", True)
+        rabtnParitySumHLByte.Checked = GetSetting("SerialPort1", "MySerialStartup", "rabtnParitySumHLByte", False)
+        rabtnParitySumHL.Checked = GetSetting("SerialPort1", "MySerialStartup", "rabtnParitySumHL", False)
+        '偶校验-----------------------------------------------
+
+        'CRC和校验选项-------------------------------------------------------------------------------
+        My.Forms.crc.rdbSum1.Checked = GetSetting("SerialPort1", "crc", "rdbSum1", True)
+        My.Forms.crc.rdbSum2.Checked = GetSetting("SerialPort1", "crc", "rdbSum2", True)
+        My.Forms.crc.rdbSum3.Checked = GetSetting("SerialPort1", "crc", "rdbSum3", True)
+
+        My.Forms.crc.rdbCRC8_1.Checked = GetSetting("SerialPort1", "crc", "rdbCRC8_1", False)
+        My.Forms.crc.rdbCRC8_2.Checked = GetSetting("SerialPort1", "crc", "rdbCRC8_2", False)
+        My.Forms.crc.rdbCRC8_3.Checked = GetSetting("SerialPort1", "crc", "rdbCRC8_3", False)
+
+        My.Forms.crc.rdbCRC16_1.Checked = GetSetting("SerialPort1", "crc", "rdbCRC16_1", False)
+        My.Forms.crc.rdbCRC16_2.Checked = GetSetting("SerialPort1", "crc", "rdbCRC16_2", False)
+        My.Forms.crc.rdbCRC16_3.Checked = GetSetting("SerialPort1", "crc", "rdbCRC16_3", False)
+
+        My.Forms.crc.rdbCRC32_1.Checked = GetSetting("SerialPort1", "crc", "rdbCRC32_1", False)
+        My.Forms.crc.rdbCRC32_2.Checked = GetSetting("SerialPort1", "crc", "rdbCRC32_2", False)
+        My.Forms.crc.rdbCRC32_3.Checked = GetSetting("SerialPort1", "crc", "rdbCRC32_3", False)
+        'CRC和校验选项-------------------------------------------------------------------------------
+
+        chxAutoParity.Checked = GetSetting("SerialPort1", "MySerialStartup", "chxAutoSearchSerial", False)
+
+        cbxUdpOrTcp.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxUdpOrTcp", 0)           'Udp或者Tcp                tcp:1        undp:0
+        cbxServerIp.Text = GetSetting("SerialPort1", "MySerialStartup", "cbxServerIp", "127.0.0.1")             'ip地址
+        cbxPort.Text = GetSetting("SerialPort1", "MySerialStartup", "cbxPort", "6666")                          '端口号
+
+        cbxDisplayOption.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxDisplayOption", 0)
+
+
+        '第一次加载该窗体
+        boolFirstLoad = True
+
+        '串口--------------------------------------------------------------------
+        '查询可用的端口号
+        Dim portnames() As String = GetAvaliableSerialPorts()
+
+        'Com口列表框中的列表项
+        Dim i As Integer
+
+        cbxComName.Items.Clear()
+
+        For i = 0 To portnames.Length - 1
+            cbxComName.Items.Add(portnames(i))  '增加到下拉列表中
+
+        Next
+        ' The saved index must fit the list just built. An index past the last port, or any index
+        ' when no port is found, throws ArgumentOutOfRangeException.
+        cbxComName.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxComName", 0)
+
+        ' A saved -1 means nothing was selected, so fall back to the first port.
+        If cbxComName.SelectedIndex = -1 Then
+            cbxComName.SelectedIndex = 0
+        End If
+
+
+        ' The default 6 is a position in the baud list, not a rate.
+        cbxBoudRate.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxBoudRate", 6)        '波特率
+        If cbxBoudRate.SelectedIndex = -1 Then
+            cbxBoudRate.SelectedIndex = 6
+        End If
+
+        cbxDataBits.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxDataBits", 0)      '数据位
+        If cbxDataBits.SelectedIndex = -1 Then
+            cbxDataBits.SelectedIndex = 0
+        End If
+
+
+        cbxParityBits.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxParityBits", 0)  '校验位
+
+        If cbxParityBits.SelectedIndex = -1 Then
+            cbxParityBits.SelectedIndex = 0
+        End If
+
+
+        cbxStopBits.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxStopBits", 0)      '停止位
+
+        If cbxStopBits.SelectedIndex = -1 Then
+            cbxStopBits.SelectedIndex = 0
+        End If
+
+
+        lblComStatus.ForeColor = Color.Black
+
+        With MySerialPorts
+            ' Port settings come from the item text, so the baud rate, data bits and stop bits
+            ' items must be plain numbers for CInt. The port is only configured here, not opened.
+            .PortName = cbxComName.Items(cbxComName.SelectedIndex).ToString
+            .BaudRate = CInt(cbxBoudRate.Items(cbxBoudRate.SelectedIndex).ToString)
+            .DataBits = CInt(cbxDataBits.Items(cbxDataBits.SelectedIndex).ToString)   '数据位
+            ' The number becomes a StopBits value directly, so 1 is One and 2 is Two. An item of
+            ' "1.5" would be rounded by CInt to 2 and give Two.
+            .StopBits = CInt(cbxStopBits.Items(cbxStopBits.SelectedIndex).ToString)       '停止位
+            ' Parity is taken from the list position, not the item text, so the list order must
+            ' follow the Parity enum: None, Odd, Even, Mark, Space.
+            .Parity = CInt(cbxParityBits.SelectedIndex.ToString)
+
+        End With
+        '串口--------------------------------------------------------------------
+
+
+    End Sub
+#End Region
+
+End Class
