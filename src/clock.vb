@@ -17,6 +17,12 @@ Public Class clock
         AddHandler Me.MouseDown, AddressOf clock_MouseDown
     End Sub
 
+    '按下鼠标开始拖动窗口，MouseMove跟随，MouseUp结束
+    Private Sub clock_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        bformdragging = True
+        opointclicked = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub clock_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         '置标识变量为假  
         bformdragging = False

@@ -8,10 +8,84 @@ Partial Public Class sendAutoParity
     Inherits System.Windows.Forms.Form
 
 #Region "声明部分"
+    '接收线程、UDP和TCP线程把收到的一块数据交给界面线程：strData给主显示区，strData2给对比显示窗口
+    Public Delegate Sub MyDelegate(ByVal strData As String, ByVal strData2 As String)
 #End Region
 
 #Region "控件"
     Private WithEvents MySerialPorts As System.IO.Ports.SerialPort
+
+    Public Sub New()
+        ' The designer sets txtTimerSend1–3.Text, and their TextChanged handlers set the timers'
+        ' Interval, so the port and the timers must exist before InitializeComponent runs.
+        MySerialPorts = New SerialPort
+        Timer1 = New Timer
+        Timer2 = New Timer
+        Timer3 = New Timer
+        InitializeComponent()
+    End Sub
+
+    Private Sub sendAutoParity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Try
+            CommPortStup()
+        Catch ex As Exception
+            '没有串口，或保存的COM序号超出列表时，提示后继续，网络部分照常可用
+            MessageBox.Show(ex.Message, "串口设置")
+        End Try
+        chxCloseDate_CheckedChanged(Nothing, Nothing)
+    End Sub
+
+    '关闭时保存CommPortStup读取的设置，下次启动时还原
+    Private Sub sendAutoParity_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        If MySerialPorts.IsOpen Then
+            MySerialPorts.Close()
+        End If
+        SaveSetting("SerialPort1", "MySerialStartup", "chxAutoClear", chxAutoClear.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxHexSend1", chxHexSend1.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxHexSend2", chxHexSend2.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxHexSend3", chxHexSend3.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtTimerSend1", txtTimerSend1.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtTimerSend2", txtTimerSend2.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtTimerSend3", txtTimerSend3.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtSendData1", txtSendData1.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtSendData2", txtSendData2.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtSendData3", txtSendData3.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtDisplaySavePath", txtDisplaySavePath.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxCloseDate", chxCloseDate.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxCloseTime", chxCloseTime.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxOnlyDataDisplay", chxOnlyDataDisplay.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxSendDisplay", chxSendDisplay.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxAutoCr", chxAutoCr.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rdbAddCycle1", rdbAddCycle1.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rdbAddCycle2", rdbAddCycle2.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rdbAddCycle3", rdbAddCycle3.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rdbAddCycle4", rdbAddCycle4.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rabAutoAddLH", rabAutoAddLH.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rabAutoAddHL", rabAutoAddHL.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtAutoAddByteNum1", txtAutoAddByteNum1.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtAutoAddByteNum2", txtAutoAddByteNum2.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtAutoAddByteNum3", txtAutoAddByteNum3.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtAutoAddValue1", txtAutoAddValue1.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtAutoAddValue2", txtAutoAddValue2.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "txtAutoAddValue3", txtAutoAddValue3.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "rabtnParityLowByte", rabtnParityLowByte.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rabtnParitySumHLByte", rabtnParitySumHLByte.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "rabtnParitySumHL", rabtnParitySumHL.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "chxAutoSearchSerial", chxAutoParity.Checked)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxUdpOrTcp", cbxUdpOrTcp.SelectedIndex)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxServerIp", cbxServerIp.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxPort", cbxPort.Text)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxDisplayOption", cbxDisplayOption.SelectedIndex)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxComName", cbxComName.SelectedIndex)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxBoudRate", cbxBoudRate.SelectedIndex)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxDataBits", cbxDataBits.SelectedIndex)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxParityBits", cbxParityBits.SelectedIndex)
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxStopBits", cbxStopBits.SelectedIndex)
+        '校验类型(crc节)由crc窗口关闭时保存
+        If My.Forms.crc.Visible Then
+            My.Forms.crc.Close()
+        End If
+    End Sub
 #End Region
 
 #Region "处理串口读到的数据"
@@ -153,6 +227,17 @@ Partial Public Class sendAutoParity
     End Sub
 
 
+    '自动回复：收到的数据包含要判断的内容（不分大小写）时，像发送区一样发出回复数据
+    Private Sub autoReplyFunction(ByVal strData As String)
+        With My.Forms.autoReply
+            If .txtReceiveKey.TextLength > 0 And strData.ToUpper().Contains(.txtReceiveKey.Text.ToUpper()) Then
+                boolHexSelectFlag = .chxReplyHex.Checked
+                SendData(.txtReplyData.Text)
+                boolAutoReplyDone = True
+            End If
+        End With
+    End Sub
+
     Private Sub SaveDisplayDatas(ByVal str As String)
         Try
             ' The file is opened in append mode and closed for every line, so each call adds one
@@ -167,6 +252,47 @@ Partial Public Class sendAutoParity
     End Sub
 
 
+#End Region
+
+#Region "显示格式"
+    '显示日期、显示时间改变时重新组成时间格式
+    Private Sub chxCloseDate_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chxCloseDate.CheckedChanged, chxCloseTime.CheckedChanged
+        strDisPlayDate = IIf(chxCloseDate.Checked, "yyyy-MM-dd ", "")
+        strDisPlayTime = IIf(chxCloseTime.Checked, "HH:mm:ss.fff", "")
+        strDisplayDateTimeFormat = Trim(strDisPlayDate + strDisPlayTime)
+    End Sub
+
+    Private Function strDiaplayFormatRx(ByVal strFormat As String) As String
+        Return strDiaplayFormat(strFormat, "收←")
+    End Function
+
+    Private Function strDiaplayFormatTx(ByVal strFormat As String) As String
+        Return strDiaplayFormat(strFormat, "发→")
+    End Function
+
+    '每块数据前的文字：自动换行时先换行；不是仅数据时加上时间和收发标记
+    Private Function strDiaplayFormat(ByVal strFormat As String, ByVal strMark As String) As String
+        Dim str As String = ""
+        If chxAutoCr.Checked Then
+            str = vbCrLf
+        End If
+        If Not chxOnlyDataDisplay.Checked Then
+            If strFormat <> "" Then
+                str += "[" + DateTime.Now.ToString(strFormat) + "]"
+            End If
+            str += strMark
+        End If
+        Return str
+    End Function
+#End Region
+
+#Region "串口列表"
+    '本机可用的串口名，排好序
+    Private Function GetAvaliableSerialPorts() As String()
+        Dim portNames As String() = SerialPort.GetPortNames()
+        Array.Sort(portNames)
+        Return portNames
+    End Function
 #End Region
 
 #Region "打开串口时颜色的变化"
@@ -184,6 +310,28 @@ Partial Public Class sendAutoParity
         btnPauseDisplay.BackColor = Color.WhiteSmoke
         btnOpenSerialPort.BackColor = Color.WhiteSmoke
 
+    End Sub
+#End Region
+
+#Region "网络发送"
+    'TCP Server 已连接的客户端，键为 ip:port
+    Private tcpClients As New Dictionary(Of String, Socket)
+
+    '经运行中的服务器发送：UDP发到目标IP和端口，TCP Server发到客户端列表中选中的客户端
+    Private Sub udpSendData(ByVal bytes As Byte())
+        If ssocketTcp Is Nothing Then
+            ssocket.SendTo(bytes, New IPEndPoint(IPAddress.Parse(Trim(txtUdpMuBiaoIp.Text)), CInt(txtUdpMuBiaoPort.Text)))
+        Else
+            tcpClients(cbxClientList.Text).Send(bytes)
+        End If
+    End Sub
+
+    '把正在显示的这块数据的发送方加入客户端列表
+    Private Sub clientListUpdate()
+        Dim strClient As String = udpClientIp + ":" + udpClientPort
+        If Not cbxClientList.Items.Contains(strClient) Then
+            cbxClientList.Items.Add(strClient)
+        End If
     End Sub
 #End Region
 

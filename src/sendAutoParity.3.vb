@@ -245,6 +245,61 @@ Partial Public Class sendAutoParity
         End Try
     End Sub
 
+    '发送后自动增加（低前高后）：第n字节是计数的最低字节
+    Private Function AutoAdd(ByVal byteNum As String, ByVal value As String) As String
+        Return AutoAddBytes(Val(byteNum), Val(value), False)
+    End Function
+
+    '发送后自动增加（高前低后）：第n字节是计数的最高字节，n记在本发送区的起始字节里
+    Private Function AutoAddHL(ByVal byteNum As String, ByVal value As String, ByVal area As Integer) As String
+        Select Case area
+            Case 1
+                intStartByte1 = Val(byteNum)
+            Case 2
+                intStartByte2 = Val(byteNum)
+            Case 3
+                intStartByte3 = Val(byteNum)
+        End Select
+        Return AutoAddBytes(Val(byteNum), Val(value), True)
+    End Function
+
+    ' The counter is 1 to 4 bytes (rdbAddCycle1–4) from byte n of the frame last sent in hex; the
+    ' step carries from its low byte to its high byte and wraps within its width. A frame that is
+    ' not hex, or too short for the counter, comes back unchanged.
+    Private Function AutoAddBytes(ByVal n As Integer, ByVal stepValue As Long, ByVal boolHighFirst As Boolean) As String
+        Dim width As Integer = 1
+        If rdbAddCycle2.Checked Then width = 2
+        If rdbAddCycle3.Checked Then width = 3
+        If rdbAddCycle4.Checked Then width = 4
+        Dim frame As Byte()
+        Try
+            frame = stringToHexStrArr(strSendStringTemp)
+        Catch ex As Exception
+            Return strSendStringTemp
+        End Try
+        If n < 1 Or n - 1 + width > frame.Length Then
+            Return strSendStringTemp
+        End If
+        Dim counter As Long = 0
+        Dim k As Integer
+        For k = 0 To width - 1
+            counter += CLng(frame(AutoAddIndex(n, k, width, boolHighFirst))) << (8 * k)
+        Next
+        counter = (counter + stepValue) And ((1L << (8 * width)) - 1)
+        For k = 0 To width - 1
+            frame(AutoAddIndex(n, k, width, boolHighFirst)) = CByte((counter >> (8 * k)) And &HFF)
+        Next
+        Return String.Join(" ", Array.ConvertAll(frame, Function(b) b.ToString("X2")))
+    End Function
+
+    '计数第k个字节（0为最低字节）在帧中的位置
+    Private Function AutoAddIndex(ByVal n As Integer, ByVal k As Integer, ByVal width As Integer, ByVal boolHighFirst As Boolean) As Integer
+        If boolHighFirst Then
+            Return n - 1 + width - 1 - k
+        End If
+        Return n - 1 + k
+    End Function
+
     Private Sub txtTimerSend1_KeyPress(sender As Object, e As KeyPressEventArgs)
         ' Only digits and backspace (ChrW(8)) are accepted from the keyboard, so the interval text
         ' parses as a whole number.
