@@ -14,6 +14,7 @@ Partial Public Class sendAutoParity
 
 #Region "控件"
     Private WithEvents MySerialPorts As System.IO.Ports.SerialPort
+    Private serialReceiveThread As Threading.Thread
 
     Public Sub New()
         ' The designer sets txtTimerSend1–3.Text, and their TextChanged handlers set the timers'
@@ -23,6 +24,7 @@ Partial Public Class sendAutoParity
         Timer2 = New Timer
         Timer3 = New Timer
         InitializeComponent()
+        MyReceiveDelegate = New MyDelegate(AddressOf MyStringProcessing)
     End Sub
 
     Private Sub sendAutoParity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
@@ -236,6 +238,57 @@ Partial Public Class sendAutoParity
                 boolAutoReplyDone = True
             End If
         End With
+    End Sub
+
+    ' Mono never raises DataReceived, so while the port is open this thread of the program's own
+    ' waits for data, lets the receive delay gather the rest of the chunk, and reads it all.
+    Private Sub SerialReceive()
+        Try
+            While MySerialPorts.IsOpen
+                If MySerialPorts.BytesToRead > 0 Then
+                    Threading.Thread.Sleep(intSerialReceiveDelayMs)
+                    Dim bytes(MySerialPorts.BytesToRead - 1) As Byte
+                    MySerialPorts.Read(bytes, 0, bytes.Length)
+                    uintReceiveBytesCount += bytes.Length
+                    uintReceiveFramesCount += 1
+                    ReceiveDisplay(bytes, "", MyReceiveDelegate)
+                Else
+                    Threading.Thread.Sleep(10)
+                End If
+            End While
+        Catch ex As Exception
+            '串口在读的时候被关闭，线程结束
+        End Try
+    End Sub
+
+    ' Converts a received chunk by 接收显示的编码格式 (intCbxOption) and hands it, with strHead
+    ' before it, to the UI thread: strData for the main display, strData2 for the compare window
+    ' (the hex when the display is a text encoding, the GB2312 text when it is a number base).
+    Private Sub ReceiveDisplay(ByVal bytes As Byte(), ByVal strHead As String, ByVal myDelegate As MyDelegate)
+        Dim gb2312 As System.Text.Encoding = System.Text.Encoding.GetEncoding("GB2312")
+        Dim strData, strData2 As String
+        If intCbxOption < 6 Then
+            strData = New System.Text.Encoding() {System.Text.Encoding.ASCII, System.Text.Encoding.Unicode, gb2312, System.Text.Encoding.UTF8, System.Text.Encoding.UTF7, System.Text.Encoding.UTF32}(intCbxOption).GetString(bytes)
+            strData2 = BytesToBase(bytes, 16, 2)
+        Else
+            '十六进制、十进制、八进制、二进制
+            strData = BytesToBase(bytes, New Integer() {16, 10, 8, 2}(intCbxOption - 6), New Integer() {2, 0, 0, 8}(intCbxOption - 6))
+            strData2 = gb2312.GetString(bytes)
+        End If
+        Me.BeginInvoke(myDelegate, strHead + strData, strHead + strData2)
+    End Sub
+
+    '每个字节写成指定进制的数字（不足位数前面补0，十六进制为大写）和一个空格
+    Private Function BytesToBase(ByVal bytes As Byte(), ByVal intBase As Integer, ByVal intDigits As Integer) As String
+        Dim str As New System.Text.StringBuilder
+        For Each b As Byte In bytes
+            str.Append(Convert.ToString(b, intBase).ToUpper().PadLeft(intDigits, "0"c) + " ")
+        Next
+        Return str.ToString()
+    End Function
+
+    Private Sub cbxDisplayOption_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbxDisplayOption.SelectedIndexChanged
+        intCbxOption = cbxDisplayOption.SelectedIndex
     End Sub
 
     Private Sub SaveDisplayDatas(ByVal str As String)
@@ -474,6 +527,16 @@ Partial Public Class sendAutoParity
 
         lblComStatus.ForeColor = Color.Black
 
+        SerialPortSetup()
+        '串口--------------------------------------------------------------------
+
+
+    End Sub
+#End Region
+
+#Region "打开串口"
+    '按五个框当前的选择设置串口
+    Private Sub SerialPortSetup()
         With MySerialPorts
             ' Port settings come from the item text, so the baud rate, data bits and stop bits
             ' items must be plain numbers for CInt. The port is only configured here, not opened.
@@ -488,9 +551,26 @@ Partial Public Class sendAutoParity
             .Parity = CInt(cbxParityBits.SelectedIndex.ToString)
 
         End With
-        '串口--------------------------------------------------------------------
+    End Sub
 
-
+    Private Sub btnOpenSerialPort_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnOpenSerialPort.Click
+        If MySerialPorts.IsOpen Then
+            '关闭串口后接收线程随之结束
+            MySerialPorts.Close()
+            CloseStatusDisplay()
+        Else
+            Try
+                SerialPortSetup()
+                MySerialPorts.Open()
+                OpenStatusDisplay()
+                serialReceiveThread = New Threading.Thread(AddressOf SerialReceive)
+                serialReceiveThread.IsBackground = True
+                serialReceiveThread.Start()
+            Catch ex As Exception
+                CloseStatusDisplay()
+                MessageBox.Show(ex.Message, "打开串口错误")
+            End Try
+        End If
     End Sub
 #End Region
 

@@ -58,6 +58,7 @@ Public Module Ui
 
     ''' <summary>Shows the main window and picks the stand-in's port, as a user would.</summary>
     Public Function OpenMain() As obtaLia.sendAutoParity
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxComName", "0")
         Run(Sub()
                 Dim f As obtaLia.sendAutoParity = obtaLia.My.MyProject.Forms.sendAutoParity
                 f.Show()
@@ -87,5 +88,55 @@ Public Module Ui
                     Return False
                 End Function, ms)
         Return found
+    End Function
+
+    ''' <summary>Clicks a button as a user does, bringing its tab page to the front first.</summary>
+    Public Sub Click(ByVal b As Button)
+        Run(Sub()
+                Dim c As Control = b
+                While c.Parent IsNot Nothing
+                    If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+                    c = c.Parent
+                End While
+                b.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Opens the main window's port on the stand-in, and the far end for the test.</summary>
+    Public Function OpenPort(ByVal f As obtaLia.sendAutoParity) As SerialPort
+        Click(f.btnOpenSerialPort)
+        Assert.Equal("关闭串口", Run(Function() f.btnOpenSerialPort.Text))
+        Dim far As New SerialPort(FarName)
+        far.Open()
+        far.DiscardInBuffer()
+        Return far
+    End Function
+
+    ''' <summary>Runs body with the main window's port open on the stand-in, then closes both.</summary>
+    Public Sub WithPort(ByVal body As Action(Of obtaLia.sendAutoParity, SerialPort))
+        Dim f As obtaLia.sendAutoParity = OpenMain()
+        Dim far As SerialPort = Nothing
+        Try
+            far = OpenPort(f)
+            body(f, far)
+        Finally
+            If far IsNot Nothing Then far.Close()
+            CloseMain()
+        End Try
+    End Sub
+
+    ''' <summary>Reads what reaches the far end within ms, up to count bytes.</summary>
+    Public Function FarRead(ByVal far As SerialPort, Optional ByVal count As Integer = Integer.MaxValue, Optional ByVal ms As Integer = 1500) As Byte()
+        Dim got As New List(Of Byte)
+        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+        While got.Count < count And sw.ElapsedMilliseconds < ms
+            If far.BytesToRead > 0 Then
+                Dim buf(far.BytesToRead - 1) As Byte
+                got.AddRange(buf.Take(far.Read(buf, 0, buf.Length)))
+            Else
+                Thread.Sleep(20)
+            End If
+        End While
+        Return got.ToArray()
     End Function
 End Module
