@@ -405,11 +405,17 @@ Partial Public Class sendAutoParity
 
     End Sub
 
-    Private Sub btnParitySum1_Click(sender As Object, e As EventArgs)
+    Private Sub btnParitySum1_Click(sender As Object, e As EventArgs) Handles btnParitySum1.Click
         sendParity1()
 
     End Sub
 
+
+    '校验类型设置：各发送区的校验方式在crc窗口里选择
+    Private Sub btnMoreParitySetting_Click(sender As Object, e As EventArgs) Handles btnMoreParitySetting.Click
+        My.Forms.crc.Show()
+        My.Forms.crc.Activate()
+    End Sub
 
     Private Sub sendParity1()
 
@@ -447,7 +453,7 @@ Partial Public Class sendAutoParity
 
     End Sub
 
-    Private Sub btnParitySum2_Click(sender As Object, e As EventArgs)
+    Private Sub btnParitySum2_Click(sender As Object, e As EventArgs) Handles btnParitySum2.Click
         sendParity2()
     End Sub
 
@@ -481,7 +487,7 @@ Partial Public Class sendAutoParity
 
     End Sub
 
-    Private Sub btnParitySum3_Click(sender As Object, e As EventArgs)
+    Private Sub btnParitySum3_Click(sender As Object, e As EventArgs) Handles btnParitySum3.Click
         sendParity3()
 
     End Sub
