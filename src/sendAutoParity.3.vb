@@ -709,7 +709,7 @@ Partial Public Class sendAutoParity
         Return tempstring
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         AboutBox1.ShowDialog()
         AboutBox1.TopMost = True
         AboutBox1.TopMost = False
@@ -717,7 +717,7 @@ Partial Public Class sendAutoParity
 
 
     '清除缓存数据
-    Private Sub btnClearData_Click(sender As Object, e As EventArgs)
+    Private Sub btnClearData_Click(sender As Object, e As EventArgs) Handles btnClearData.Click
         '清除显示区域数据
         txtDisplay.Clear()
         txtDisplay2.TextBox1.Clear()
@@ -780,8 +780,74 @@ Partial Public Class sendAutoParity
     End Sub
 
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         txtFilter.Clear()
+    End Sub
+
+    '查找关键字：每次点击换下一种颜色，给显示区里所有的关键字（不分大小写）加背景色
+    Private Sub btnFind_Click(sender As Object, e As EventArgs) Handles btnFind.Click
+        If txtFilter.TextLength = 0 Then
+            Return
+        End If
+        Dim myColor As Color = New Color() {Yellow, Cyan, Lime, Orange, Pink, Violet, LightSkyBlue}(intBackColorLoopCount Mod 7)
+        intBackColorLoopCount += 1
+        intFindNext = InStr(1, txtDisplay.Text.ToUpper(), txtFilter.Text.ToUpper())
+        While intFindNext > 0
+            txtDisplay.SelectionStart = intFindNext - 1
+            txtDisplay.SelectionLength = txtFilter.TextLength
+            txtDisplay.SelectionBackColor = myColor
+            intFindNext = InStr(intFindNext + txtFilter.TextLength, txtDisplay.Text.ToUpper(), txtFilter.Text.ToUpper())
+        End While
+    End Sub
+
+    '保存数据：保存时按钮变亮，MyStringProcessing和SendData把收发的数据追加到文件
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        If btnSave.Text = "保存数据" Then
+            btnSave.Text = "停止保存"
+            btnSave.BackColor = Gold
+        Else
+            btnSave.Text = "保存数据"
+            btnSave.BackColor = SystemColors.ButtonFace
+        End If
+    End Sub
+
+    Private Sub btnChangeSavePath_Click(sender As Object, e As EventArgs) Handles btnChangeSavePath.Click
+        SaveFileDialog1.Filter = " Text Decuments (*.txt) | *.txt|All files (*.*)|*.*"
+        SaveFileDialog1.FileName = txtDisplaySavePath.Text
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            txtDisplaySavePath.Text = SaveFileDialog1.FileName
+        End If
+    End Sub
+
+    '对比显示：收到的数据同时以另一种形式显示在对比窗口，关闭窗口即停止
+    Private Sub btnDisplayBoth_Click(sender As Object, e As EventArgs) Handles btnDisplayBoth.Click
+        My.Forms.txtDisplay2.boolHexAsciiBothDisplay = True
+        My.Forms.txtDisplay2.Show()
+    End Sub
+
+    Private Sub btnAutoReply_Click(sender As Object, e As EventArgs) Handles btnAutoReply.Click
+        My.Forms.autoReply.Show()
+    End Sub
+
+    Private Sub btnTimerClock_Click(sender As Object, e As EventArgs) Handles btnTimerClock.Click
+        My.Forms.clock.Show()
+    End Sub
+
+    Private Sub btnAscii_Click(sender As Object, e As EventArgs) Handles btnAscii.Click
+        My.Forms.AsciiTableForm.Show()
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        My.Forms.formShuoMing.Show()
+    End Sub
+
+    '高级设置：串口接收延时
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        My.Forms.formAdvanced.Show()
+    End Sub
+
+    Private Sub btnTopMost_Click(sender As Object, e As EventArgs) Handles btnTopMost.Click
+        Me.TopMost = Not Me.TopMost
     End Sub
 
 End Class
