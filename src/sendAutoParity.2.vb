@@ -25,6 +25,8 @@ Partial Public Class sendAutoParity
         Timer3 = New Timer
         InitializeComponent()
         MyReceiveDelegate = New MyDelegate(AddressOf MyStringProcessing)
+        udpTcpDelegate = New MyDelegate(AddressOf NetworkStringProcessing)
+        ssocketDelegate = New MyDelegate(AddressOf TcpClientListUpdate)
     End Sub
 
     Private Sub sendAutoParity_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
@@ -42,6 +44,7 @@ Partial Public Class sendAutoParity
         If MySerialPorts.IsOpen Then
             MySerialPorts.Close()
         End If
+        ServerStop()
         SaveSetting("SerialPort1", "MySerialStartup", "chxAutoClear", chxAutoClear.Checked)
         SaveSetting("SerialPort1", "MySerialStartup", "chxHexSend1", chxHexSend1.Checked)
         SaveSetting("SerialPort1", "MySerialStartup", "chxHexSend2", chxHexSend2.Checked)
@@ -375,7 +378,9 @@ Partial Public Class sendAutoParity
         If ssocketTcp Is Nothing Then
             ssocket.SendTo(bytes, New IPEndPoint(IPAddress.Parse(Trim(txtUdpMuBiaoIp.Text)), CInt(txtUdpMuBiaoPort.Text)))
         Else
-            tcpClients(cbxClientList.Text).Send(bytes)
+            SyncLock tcpClients
+                tcpClients(cbxClientList.Text).Send(bytes)
+            End SyncLock
         End If
     End Sub
 
@@ -384,6 +389,162 @@ Partial Public Class sendAutoParity
         Dim strClient As String = udpClientIp + ":" + udpClientPort
         If Not cbxClientList.Items.Contains(strClient) Then
             cbxClientList.Items.Add(strClient)
+        End If
+    End Sub
+
+    '创建服务器 / 停止服务器：按协议类型在本地IP和端口上开UDP或TCP Server
+    Private Sub btnTcpUdpStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnTcpUdpStart.Click
+        If btnTcpUdpStart.Text <> "创建服务器" Then
+            ServerStop()
+            Return
+        End If
+        Try
+            Dim ep As New IPEndPoint(IPAddress.Parse(Trim(cbxServerIp.Text)), CInt(cbxPort.Text))
+            If cbxUdpOrTcp.SelectedIndex = 1 Then
+                ssocketTcp = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
+                ssocketTcp.Bind(ep)
+                ssocketTcp.Listen(10)
+                _secondaryThread = New Threading.Thread(AddressOf TcpAccept)
+                _secondaryThread.IsBackground = True
+                _secondaryThread.Start()
+            Else
+                ssocket = New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
+                ssocket.Bind(ep)
+                _mainThread = New Threading.Thread(AddressOf UdpReceive)
+                _mainThread.IsBackground = True
+                _mainThread.Start()
+            End If
+        Catch ex As Exception
+            ServerStop()
+            MessageBox.Show(ex.Message, "创建服务器错误")
+            Return
+        End Try
+        btnTcpUdpStart.Text = "停止服务器"
+        lblServerStatus.ForeColor = Color.Red
+        ServerControlsVisible(True)
+    End Sub
+
+    '关闭服务器的套接字，接收线程随之结束
+    Private Sub ServerStop()
+        If ssocket IsNot Nothing Then
+            ssocket.Close()
+            ssocket = Nothing
+        End If
+        If ssocketTcp IsNot Nothing Then
+            ssocketTcp.Close()
+            ssocketTcp = Nothing
+        End If
+        SyncLock tcpClients
+            For Each client As Socket In tcpClients.Values
+                client.Close()
+            Next
+            tcpClients.Clear()
+        End SyncLock
+        cbxClientList.Items.Clear()
+        boolUdpConnectSuccess = False
+        btnTcpUdpStart.Text = "创建服务器"
+        lblServerStatus.ForeColor = Color.Black
+        ServerControlsVisible(False)
+    End Sub
+
+    Private Sub ServerControlsVisible(ByVal boolVisible As Boolean)
+        cbxClientList.Visible = boolVisible
+        chxUdpSend.Visible = boolVisible
+        txtUdpMuBiaoIp.Visible = boolVisible
+        txtUdpMuBiaoPort.Visible = boolVisible
+        Label27.Visible = boolVisible
+    End Sub
+
+    Private Sub UdpReceive()
+        Dim buffer(65535) As Byte
+        Try
+            While True
+                Dim remote As EndPoint = New IPEndPoint(IPAddress.Any, 0)
+                Dim n As Integer = ssocket.ReceiveFrom(buffer, remote)
+                NetworkReceive(buffer.Take(n).ToArray(), remote)
+            End While
+        Catch ex As Exception
+            '服务器停止，线程结束
+        End Try
+    End Sub
+
+    Private Sub TcpAccept()
+        Try
+            While True
+                sSocketNew = ssocketTcp.Accept()
+                Dim client As Socket = sSocketNew
+                Dim strClient As String = client.RemoteEndPoint.ToString()
+                SyncLock tcpClients
+                    tcpClients(strClient) = client
+                End SyncLock
+                Me.BeginInvoke(ssocketDelegate, strClient, "连接")
+                thsocket = New Threading.Thread(Sub() TcpReceive(client, strClient))
+                thsocket.IsBackground = True
+                thsocket.Start()
+            End While
+        Catch ex As Exception
+            '服务器停止，线程结束
+        End Try
+    End Sub
+
+    '一个TCP客户端的接收线程，客户端断开后从列表中去掉
+    Private Sub TcpReceive(ByVal client As Socket, ByVal strClient As String)
+        Dim buffer(65535) As Byte
+        Try
+            Dim remote As EndPoint = client.RemoteEndPoint
+            Dim n As Integer = client.Receive(buffer)
+            While n > 0
+                NetworkReceive(buffer.Take(n).ToArray(), remote)
+                n = client.Receive(buffer)
+            End While
+            client.Close()
+            SyncLock tcpClients
+                tcpClients.Remove(strClient)
+            End SyncLock
+            Me.BeginInvoke(ssocketDelegate, strClient, "断开")
+        Catch ex As Exception
+            '服务器停止，线程结束
+        End Try
+    End Sub
+
+    'TCP客户端连接时加入客户端列表，断开时去掉
+    Private Sub TcpClientListUpdate(ByVal strClient As String, ByVal strState As String)
+        If strState = "断开" Then
+            cbxClientList.Items.Remove(strClient)
+        ElseIf Not cbxClientList.Items.Contains(strClient) Then
+            cbxClientList.Items.Add(strClient)
+        End If
+    End Sub
+
+    ' A network chunk: its sender is recorded for clientListUpdate, and it is shown as a serial
+    ' chunk is, with the sender's ip:port before it unless 仅数据 is ticked.
+    Private Sub NetworkReceive(ByVal bytes As Byte(), ByVal remote As IPEndPoint)
+        udpClientIp = remote.Address.ToString()
+        udpClientPort = remote.Port.ToString()
+        boolUdpConnectSuccess = True
+        uintReceiveBytesCount += bytes.Length
+        uintReceiveFramesCount += 1
+        Dim strHead As String = ""
+        If Not chxOnlyDataDisplay.Checked Then
+            strHead = "[" + udpClientIp + ":" + udpClientPort + "]"
+        End If
+        ReceiveDisplay(bytes, strHead, udpTcpDelegate)
+    End Sub
+
+    '选中客户端时只显示它的数据
+    Private Sub NetworkStringProcessing(ByVal strData As String, ByVal strData2 As String)
+        If cbxClientList.SelectedIndex >= 0 Then
+            udpIpportFilter = cbxClientList.Text
+        End If
+        MyStringProcessing(strData, strData2)
+    End Sub
+
+    'UDP时选中的客户端就是回复的目标
+    Private Sub cbxClientList_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cbxClientList.SelectedIndexChanged
+        If ssocket IsNot Nothing And cbxClientList.SelectedIndex >= 0 Then
+            Dim strClient As String = cbxClientList.Text
+            txtUdpMuBiaoIp.Text = strClient.Substring(0, strClient.LastIndexOf(":"))
+            txtUdpMuBiaoPort.Text = strClient.Substring(strClient.LastIndexOf(":") + 1)
         End If
     End Sub
 #End Region
