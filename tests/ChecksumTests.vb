@@ -98,9 +98,18 @@ Public Class ChecksumTests
                      Click(f.btnSendData1)
                      Assert.Equal(New Byte() {1, 2, 3}, FarRead(far, 3))
                      Assert.Equal("02 02 04", Run(Function() f.txtSendData1.Text))
+
+                     Run(Sub()
+                             f.chxAutoParity.Checked = False
+                             f.rdbAddCycle4.Checked = True
+                             f.txtSendData1.Text = "01 02 03"
+                         End Sub)
+                     Click(f.btnSendData1)
+                     Assert.Equal(New Byte() {1, 2, 3}, FarRead(far, 3))
+                     Assert.Equal("01 02 03", Run(Function() f.txtSendData1.Text))
                      Run(Sub()
                              f.chxAutoAdd1.Checked = False
-                             f.chxAutoParity.Checked = False
+                             f.rdbAddCycle1.Checked = True
                          End Sub)
                  End Sub)
     End Sub

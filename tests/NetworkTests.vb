@@ -52,6 +52,13 @@ Public Class NetworkTests
                         f.cbxClientList.SelectedItem = sender
                         f.chxUdpSend.Checked = True
                     End Sub)
+                Using other As New UdpClient(New IPEndPoint(IPAddress.Loopback, 0))
+                    other.Send(Text.Encoding.ASCII.GetBytes("other"), 5, New IPEndPoint(IPAddress.Loopback, port))
+                    Thread.Sleep(200)
+                    peer.Send(Text.Encoding.ASCII.GetBytes("mine"), 4, New IPEndPoint(IPAddress.Loopback, port))
+                    Assert.True(WaitFor(Function() f.txtDisplay.Text.Contains("mine")))
+                    Assert.DoesNotContain("other", Run(Function() f.txtDisplay.Text))
+                End Using
                 Click(f.btnSendData1)
                 peer.Client.ReceiveTimeout = 3000
                 Dim from As New IPEndPoint(IPAddress.Any, 0)

@@ -94,4 +94,32 @@ Public Class SerialTests
             CloseMain()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ReceivedChunksCarryTheChosenLineBreakMomentAndMark()
+        WithPort(Sub(f, far)
+                     Dim show As Func(Of String, String) = Function(str)
+                                                               Run(Sub() f.btnClearData.PerformClick())
+                                                               far.Write(str)
+                                                               Assert.True(WaitFor(Function() f.txtDisplay.Text.EndsWith(str)))
+                                                               Return Run(Function() f.txtDisplay.Text)
+                                                           End Function
+                     Run(Sub()
+                             f.cbxDisplayOption.SelectedIndex = 0
+                             f.chxOnlyDataDisplay.Checked = False
+                             f.chxAutoCr.Checked = True
+                             f.chxCloseDate.Checked = True
+                             f.chxCloseTime.Checked = True
+                         End Sub)
+                     Assert.Matches("^\r?\n\[\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}\]收←x$", show("x"))
+                     Run(Sub()
+                             f.chxAutoCr.Checked = False
+                             f.chxCloseDate.Checked = False
+                             f.chxCloseTime.Checked = False
+                         End Sub)
+                     Assert.Equal("收←y", show("y"))
+                     Run(Sub() f.chxOnlyDataDisplay.Checked = True)
+                     Assert.Equal("z", show("z"))
+                 End Sub)
+    End Sub
 End Class
