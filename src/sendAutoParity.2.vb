@@ -252,8 +252,6 @@ Partial Public Class sendAutoParity
                     Threading.Thread.Sleep(intSerialReceiveDelayMs)
                     Dim bytes(MySerialPorts.BytesToRead - 1) As Byte
                     MySerialPorts.Read(bytes, 0, bytes.Length)
-                    uintReceiveBytesCount += bytes.Length
-                    uintReceiveFramesCount += 1
                     ReceiveDisplay(bytes, "", MyReceiveDelegate)
                 Else
                     Threading.Thread.Sleep(10)
@@ -264,10 +262,12 @@ Partial Public Class sendAutoParity
         End Try
     End Sub
 
-    ' Converts a received chunk by 接收显示的编码格式 (intCbxOption) and hands it, with strHead
-    ' before it, to the UI thread: strData for the main display, strData2 for the compare window
-    ' (the hex when the display is a text encoding, the GB2312 text when it is a number base).
+    ' Counts a received chunk, converts it by 接收显示的编码格式 (intCbxOption) and hands it, with
+    ' strHead before it, to the UI thread: strData for the main display, strData2 for the compare
+    ' window (the hex when the display is a text encoding, the GB2312 text when it is a number base).
     Private Sub ReceiveDisplay(ByVal bytes As Byte(), ByVal strHead As String, ByVal myDelegate As MyDelegate)
+        uintReceiveBytesCount += bytes.Length
+        uintReceiveFramesCount += 1
         Dim gb2312 As System.Text.Encoding = System.Text.Encoding.GetEncoding("GB2312")
         Dim strData, strData2 As String
         If intCbxOption < 6 Then
@@ -522,8 +522,6 @@ Partial Public Class sendAutoParity
         udpClientIp = remote.Address.ToString()
         udpClientPort = remote.Port.ToString()
         boolUdpConnectSuccess = True
-        uintReceiveBytesCount += bytes.Length
-        uintReceiveFramesCount += 1
         Dim strHead As String = ""
         If Not chxOnlyDataDisplay.Checked Then
             strHead = "[" + udpClientIp + ":" + udpClientPort + "]"

@@ -791,12 +791,14 @@ Partial Public Class sendAutoParity
         End If
         Dim myColor As Color = New Color() {Yellow, Cyan, Lime, Orange, Pink, Violet, LightSkyBlue}(intBackColorLoopCount Mod 7)
         intBackColorLoopCount += 1
-        intFindNext = InStr(1, txtDisplay.Text.ToUpper(), txtFilter.Text.ToUpper())
+        Dim strText As String = txtDisplay.Text.ToUpper()
+        Dim strKey As String = txtFilter.Text.ToUpper()
+        intFindNext = InStr(1, strText, strKey)
         While intFindNext > 0
             txtDisplay.SelectionStart = intFindNext - 1
-            txtDisplay.SelectionLength = txtFilter.TextLength
+            txtDisplay.SelectionLength = strKey.Length
             txtDisplay.SelectionBackColor = myColor
-            intFindNext = InStr(intFindNext + txtFilter.TextLength, txtDisplay.Text.ToUpper(), txtFilter.Text.ToUpper())
+            intFindNext = InStr(intFindNext + strKey.Length, strText, strKey)
         End While
     End Sub
 
