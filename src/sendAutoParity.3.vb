@@ -7,15 +7,126 @@ Partial Public Class sendAutoParity
     Inherits Form
 
     Private Sub SendData1()
-        SendDataArea(1)
+
+        If chxHexSend1.Checked Then
+            boolHexSelectFlag = True
+        Else
+            boolHexSelectFlag = False
+        End If
+
+        SendData(txtSendData1.Text)   '发送文本框数组
+
+        If (chxAutoAdd1.Checked And txtAutoAddByteNum1.Text.Length > 0 And Val(txtAutoAddByteNum1.Text) > 0) Then
+            If (rabAutoAddLH.Checked = True) Then
+                strSendStringTemp = AutoAdd(txtAutoAddByteNum1.Text, txtAutoAddValue1.Text)
+            Else
+                strSendStringTemp = AutoAddHL(txtAutoAddByteNum1.Text, txtAutoAddValue1.Text, 1)
+            End If
+
+
+            txtSendData1.Clear()
+
+            '自动循环计算校验
+            If (chxAutoParity.Checked = True) Then
+                intLenAutoParity1 = 1
+                If (rabtnParityLowByte.Checked) Then
+                    intLenAutoParity1 = 1
+                ElseIf (btnParitySum1.Text = "发送1 CRC16") Then
+                    intLenAutoParity1 = 2
+                ElseIf (btnParitySum1.Text = "发送1 CRC32") Then
+                    intLenAutoParity1 = 4
+                ElseIf (btnParitySum1.Text = "发送1 Sum") Then
+                    If (rabtnParitySumHLByte.Checked Or rabtnParitySumHL.Checked) Then
+                        intLenAutoParity1 = 2
+                    End If
+                End If
+
+                If strSendStringTemp.Length > (intLenAutoParity1 * 3) Then
+                    Dim checkString As String = strSendStringTemp.Substring(0, strSendStringTemp.Length - (intLenAutoParity1 * 3))
+                    txtSendData1.Text = checkString
+                    sendParity1()
+                    strSendStringTemp = txtSendData1.Text
+                End If
+
+            End If
+
+            txtSendData1.Text = strSendStringTemp
+
+            If rabAutoAddHL.Checked = True Then    '每次都显示自动加数最开始的起始值
+                txtAutoAddByteNum1.Text = intStartByte1.ToString()
+            End If
+
+        End If
     End Sub
 
     Private Sub SendData2()
-        SendDataArea(2)
+
+        If chxHexSend2.Checked Then
+            boolHexSelectFlag = True
+        Else
+            boolHexSelectFlag = False
+        End If
+
+        ' The current text is sent before the auto-add runs, so the incremented frame only goes
+        ' out on the next send.
+        SendData(txtSendData2.Text)   '发送文本框数组
+
+        If (chxAutoAdd2.Checked And txtAutoAddByteNum2.Text.Length > 0 And Val(txtAutoAddByteNum2.Text) > 0) Then
+            If (rabAutoAddLH.Checked = True) Then
+                strSendStringTemp = AutoAdd(txtAutoAddByteNum2.Text, txtAutoAddValue2.Text)
+            Else
+                strSendStringTemp = AutoAddHL(txtAutoAddByteNum2.Text, txtAutoAddValue2.Text, 2)
+            End If
+
+
+            txtSendData2.Clear()
+
+            '自动循环计算校验
+            If (chxAutoParity.Checked = True) Then
+                ' The byte count here must match what sendParity2 appends. Low-byte mode is tested
+                ' first because every checksum then adds one byte. CRC8 and the single-byte Sum
+                ' also keep 1.
+                intLenAutoParity2 = 1
+                If (rabtnParityLowByte.Checked) Then
+                    intLenAutoParity2 = 1
+                ElseIf (btnParitySum2.Text = "发送2 CRC16") Then
+                    intLenAutoParity2 = 2
+                ElseIf (btnParitySum2.Text = "发送2 CRC32") Then
+                    intLenAutoParity2 = 4
+                ElseIf (btnParitySum2.Text = "发送2 Sum") Then
+                    If (rabtnParitySumHLByte.Checked Or rabtnParitySumHL.Checked) Then
+                        intLenAutoParity2 = 2
+                    End If
+                End If
+
+                ' Each checksum byte takes three characters (" XX"), so the old checksum is cut
+                ' off before a new one is appended. With two checksum bytes, "01 02 03 AB CD" (14
+                ' characters) loses 6 and becomes "01 02 03". A string no longer than the checksum
+                ' is left as AutoAdd returned it.
+                If strSendStringTemp.Length > (intLenAutoParity2 * 3) Then
+                    Dim checkString As String = strSendStringTemp.Substring(0, strSendStringTemp.Length - (intLenAutoParity2 * 3))
+                    txtSendData2.Text = checkString
+                    sendParity2()
+                    strSendStringTemp = txtSendData2.Text
+                End If
+
+            End If
+
+            txtSendData2.Text = strSendStringTemp
+
+            If rabAutoAddHL.Checked = True Then    '每次都显示自动加数最开始的起始值
+                txtAutoAddByteNum2.Text = intStartByte2.ToString()
+            End If
+
+        End If
     End Sub
 
-
     Private Sub SendData3()
+        If chxHexSend3.Checked Then
+            boolHexSelectFlag = True
+        Else
+            boolHexSelectFlag = False
+        End If
 
         ' The file is read again before every send, so edits to it reach the next frame.
         ' strFileName3 is set only by btnOpen3. On failure the real-time box is unchecked, so the
@@ -33,88 +144,48 @@ Partial Public Class sendAutoParity
                 MessageBox.Show(ex.Message + "(先要选择要实时发送的文件数据路径，再勾选实时)", "错误提示")
             End Try
         End If
-        SendDataArea(3)
-    End Sub
+        SendData(txtSendData3.Text)   '发送文本框数组
 
-    ' Sends one area's box (1, 2 or 3) and, with 步长值 ticked, counts its frame up for the next
-    ' send, with 自增自动检验 recomputing its checksum.
-    Private Sub SendDataArea(ByVal area As Integer)
-        Dim txtSendData As TextBox = New TextBox() {txtSendData1, txtSendData2, txtSendData3}(area - 1)
-        Dim chxHexSend As CheckBox = New CheckBox() {chxHexSend1, chxHexSend2, chxHexSend3}(area - 1)
-        Dim chxAutoAdd As CheckBox = New CheckBox() {chxAutoAdd1, chxAutoAdd2, chxAutoAdd3}(area - 1)
-        Dim txtAutoAddByteNum As TextBox = New TextBox() {txtAutoAddByteNum1, txtAutoAddByteNum2, txtAutoAddByteNum3}(area - 1)
-        Dim txtAutoAddValue As TextBox = New TextBox() {txtAutoAddValue1, txtAutoAddValue2, txtAutoAddValue3}(area - 1)
-        Dim btnParitySum As Button = New Button() {btnParitySum1, btnParitySum2, btnParitySum3}(area - 1)
-
-        If chxHexSend.Checked Then
-            boolHexSelectFlag = True
-        Else
-            boolHexSelectFlag = False
-        End If
-
-        ' The current text is sent before the auto-add runs, so the incremented frame only goes
-        ' out on the next send.
-        SendData(txtSendData.Text)   '发送文本框数组
-
-        If (chxAutoAdd.Checked And txtAutoAddByteNum.Text.Length > 0 And Val(txtAutoAddByteNum.Text) > 0) Then
+        If (chxAutoAdd3.Checked And txtAutoAddByteNum3.Text.Length > 0 And Val(txtAutoAddByteNum3.Text) > 0) Then
             If (rabAutoAddLH.Checked = True) Then
-                strSendStringTemp = AutoAdd(txtAutoAddByteNum.Text, txtAutoAddValue.Text)
+                strSendStringTemp = AutoAdd(txtAutoAddByteNum3.Text, txtAutoAddValue3.Text)
             Else
-                strSendStringTemp = AutoAddHL(txtAutoAddByteNum.Text, txtAutoAddValue.Text, area)
+                strSendStringTemp = AutoAddHL(txtAutoAddByteNum3.Text, txtAutoAddValue3.Text, 3)
             End If
 
-
-            txtSendData.Clear()
-
+            txtSendData3.Clear()
             '自动循环计算校验
             If (chxAutoParity.Checked = True) Then
-                ' The byte count here must match what sendParity appends. Low-byte mode is tested
-                ' first because every checksum then adds one byte. CRC8 and the single-byte Sum
-                ' also keep 1.
-                Dim intLenAutoParity As Integer = 1
+                ' The byte count here must match what sendParity3 appends. Low-byte mode is tested
+                ' first because every checksum then adds one byte.
+                intLenAutoParity3 = 1
                 If (rabtnParityLowByte.Checked) Then
-                    intLenAutoParity = 1
-                ElseIf (btnParitySum.Text = "发送" & area & " CRC16") Then
-                    intLenAutoParity = 2
-                ElseIf (btnParitySum.Text = "发送" & area & " CRC32") Then
-                    intLenAutoParity = 4
-                ElseIf (btnParitySum.Text = "发送" & area & " Sum") Then
+                    intLenAutoParity3 = 1
+                ElseIf (btnParitySum3.Text = "发送3 CRC16") Then
+                    intLenAutoParity3 = 2
+                ElseIf (btnParitySum3.Text = "发送3 CRC32") Then
+                    intLenAutoParity3 = 4
+                ElseIf (btnParitySum3.Text = "发送3 Sum") Then
                     If (rabtnParitySumHLByte.Checked Or rabtnParitySumHL.Checked) Then
-                        intLenAutoParity = 2
+                        intLenAutoParity3 = 2
                     End If
                 End If
 
-                ' Each checksum byte takes three characters (" XX"), so the old checksum is cut
-                ' off before a new one is appended. With two checksum bytes, "01 02 03 AB CD" (14
-                ' characters) loses 6 and becomes "01 02 03". A string no longer than the checksum
-                ' is left as AutoAdd returned it.
-                If strSendStringTemp.Length > (intLenAutoParity * 3) Then
-                    Dim checkString As String = strSendStringTemp.Substring(0, strSendStringTemp.Length - (intLenAutoParity * 3))
-                    txtSendData.Text = checkString
-                    sendParity(area)
-                    strSendStringTemp = txtSendData.Text
+                If strSendStringTemp.Length > (intLenAutoParity3 * 3) Then
+                    Dim checkString As String = strSendStringTemp.Substring(0, strSendStringTemp.Length - (intLenAutoParity3 * 3))
+                    txtSendData3.Text = checkString
+                    sendParity3()
+                    strSendStringTemp = txtSendData3.Text
                 End If
 
             End If
 
-            txtSendData.Text = strSendStringTemp
-
+            txtSendData3.Text = strSendStringTemp
             If rabAutoAddHL.Checked = True Then    '每次都显示自动加数最开始的起始值
-                txtAutoAddByteNum.Text = New Integer() {intStartByte1, intStartByte2, intStartByte3}(area - 1).ToString()
+                txtAutoAddByteNum3.Text = intStartByte3.ToString()
             End If
 
         End If
-    End Sub
-
-    Private Sub sendParity(ByVal area As Integer)
-        Select Case area
-            Case 1
-                sendParity1()
-            Case 2
-                sendParity2()
-            Case 3
-                sendParity3()
-        End Select
     End Sub
 
 
@@ -736,17 +807,27 @@ Partial Public Class sendAutoParity
     End Sub
 
 
-    '暂停显示 / 暂停发送
-    Private Sub btnPauseDisplay_Click(sender As Object, e As EventArgs) Handles btnPauseDisplay.Click, btnSendPause.Click
-        ' The caption doubles as the state that SendData compares against: 暂停显示 / 继续显示
-        ' for the display, 暂停发送 / 继续发送 for sending.
-        Dim btnPause As Button = sender
-        If btnPause.Text.StartsWith("暂停") Then
-            btnPause.Text = "继续" + btnPause.Text.Substring(2)
-            btnPause.BackColor = OrangeRed
+    '暂停显示
+    Private Sub btnPauseDisplay_Click(sender As Object, e As EventArgs) Handles btnPauseDisplay.Click
+        ' The caption doubles as the display state that SendData compares against.
+        If btnPauseDisplay.Text = "暂停显示" Then
+            btnPauseDisplay.Text = "继续显示"
+            btnPauseDisplay.BackColor = OrangeRed
         Else
-            btnPause.Text = "暂停" + btnPause.Text.Substring(2)
-            btnPause.BackColor = Gold
+            btnPauseDisplay.Text = "暂停显示"
+            btnPauseDisplay.BackColor = Gold
+        End If
+
+    End Sub
+
+    '暂停发送
+    Private Sub btnSendPause_Click(sender As Object, e As EventArgs) Handles btnSendPause.Click
+        If btnSendPause.Text = "暂停发送" Then
+            btnSendPause.Text = "继续发送"
+            btnSendPause.BackColor = OrangeRed
+        Else
+            btnSendPause.Text = "暂停发送"
+            btnSendPause.BackColor = Gold
         End If
 
     End Sub

@@ -256,6 +256,9 @@ Partial Public Class sendAutoParity
     ''' before subtracting.
     ''' </summary>
     Private intLengthAllDisplayData As UInteger  '显示在txtDisplay的文字长度
+    Private intLenAutoParity1 As Integer '左边CR字节数
+    Private intLenAutoParity2 As Integer '中间CR字节数
+    Private intLenAutoParity3 As Integer '右边CR字节数
     Private strDisPlay1 As String        '左边CR显示数据
     Private strDisPlay2 As String        '中间CR显示数据
     Private StrDisPlay3 As String        'txtdisply 右边CR 显示数据

@@ -113,4 +113,35 @@ Public Class ChecksumTests
                          End Sub)
                  End Sub)
     End Sub
+
+    ' Sends one area's hex frame with 步长值 on byte n and 自增自动检验 on, checks that the frame
+    ' reached the far end as it stood, and returns the area's next frame.
+    Private Shared Function CountUp(ByVal f As obtaLia.sendAutoParity, ByVal far As SerialPort, ByVal order As RadioButton, ByVal kind As String, ByVal box As TextBox, ByVal hex As CheckBox, ByVal parity As Button, ByVal byteNum As TextBox, ByVal add As CheckBox, ByVal send As Button, ByVal frame As String, ByVal n As String) As String
+        Run(Sub()
+                order.Checked = True
+                f.rabAutoAddLH.Checked = True
+                f.rdbAddCycle1.Checked = True
+                f.chxAutoParity.Checked = True
+                hex.Checked = True
+                box.Text = frame
+                parity.Text = kind
+                byteNum.Text = n
+                add.Checked = True
+            End Sub)
+        Click(send)
+        Assert.Equal(frame, String.Join(" ", FarRead(far, frame.Split(" "c).Length).Select(Function(b) b.ToString("X2"))))
+        Run(Sub()
+                add.Checked = False
+                f.chxAutoParity.Checked = False
+            End Sub)
+        Return Run(Function() box.Text)
+    End Function
+
+    <Fact>
+    Public Sub AreasTwoAndThreeCountUpAndRecomputeTheirOwnChecksum()
+        WithPort(Sub(f, far)
+                     Assert.Equal("02 02 81 11", CountUp(f, far, f.rabtnParitySumHLByte, "发送2 CRC16", f.txtSendData2, f.chxHexSend2, f.btnParitySum2, f.txtAutoAddByteNum2, f.chxAutoAdd2, f.btnSendData2, "01 02 AA BB", "1"))
+                     Assert.Equal("01 02 04 00 07", CountUp(f, far, f.rabtnParitySumHL, "发送3 Sum", f.txtSendData3, f.chxHexSend3, f.btnParitySum3, f.txtAutoAddByteNum3, f.chxAutoAdd3, f.btnSendData3, "01 02 03 AA BB", "3"))
+                 End Sub)
+    End Sub
 End Class
