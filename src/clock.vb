@@ -118,8 +118,7 @@ Public Class clock
             strMs2 = Label4.Text.Substring(9, 3)
             intCountMs = 1000 - CInt(strMs1) + CInt(strMs2)
             strCountMs = intCountMs.ToString
-            If CInt(strCountMs) > 1000 Then
-                intTimeCountSs = intTimeCountSs + 1
+            If CInt(strCountMs) >= 1000 Then
                 intCountMs = CInt(strCountMs) - 1000
                 strCountMs = intCountMs.ToString
                 If intTimeCountSs > 59 Then

@@ -142,10 +142,16 @@ Public Class DisplayTests
             Click(f.btnTimerClock)
             Dim c As obtaLia.clock = Run(Function() obtaLia.My.MyProject.Forms.clock)
             Assert.True(WaitFor(Function() c.lblTime.Text.Contains(":")))
+            ' Started early in a second, so the stop milliseconds are past the start milliseconds.
+            WaitFor(Function() Now.Millisecond < 200, 2000)
+            Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
             Click(c.btnCount)
-            Thread.Sleep(1200)
+            Thread.Sleep(1500)
             Click(c.btnCount)
-            Assert.NotEqual("0小时0分钟0秒钟0毫秒", Run(Function() c.lblTimeCount.Text))
+            sw.Stop()
+            Dim shown As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(Run(Function() c.lblTimeCount.Text), "^0小时0分钟(\d+)秒钟(\d+)毫秒$")
+            Assert.True(shown.Success)
+            Assert.InRange(CInt(shown.Groups(1).Value) * 1000 + CInt(shown.Groups(2).Value), sw.ElapsedMilliseconds - 200, sw.ElapsedMilliseconds + 100)
             Click(c.btnClockClose)
 
             Click(f.btnAscii)
