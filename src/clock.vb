@@ -11,6 +11,7 @@ Public Class clock
     Private intTimeCountHour As Integer = 0
     Private strMs1 As String = 0
     Private strMs2 As String = 0
+    Private dateCountStart As DateTime
 
     Public Sub New()
         InitializeComponent()
@@ -71,7 +72,8 @@ Public Class clock
         lblDate.Text = DateTime.Now.ToString("yyyy-MM-dd ")
 
         intTimeCountMs = intTimeCountMs + 1
-        ' Ten ticks at the 100 ms interval set in clock_Load make one second of stopwatch time.
+        ' Ten ticks at the 100 ms interval set in clock_Load make about one second, but ticks come
+        ' late while the window is busy, so 停止 takes the counts from the clock instead.
         ' The hour count never wraps.
         If intTimeCountMs > 9 Then
             intTimeCountMs = 0
@@ -100,7 +102,8 @@ Public Class clock
         ' in the designer breaks the toggle.
         If btnCount.Text = "开始" Then
             btnCount.Text = "停止"
-            lblStartTime.Text = DateTime.Now.ToString("HH:mm:ss(fff)")
+            dateCountStart = DateTime.Now
+            lblStartTime.Text = dateCountStart.ToString("HH:mm:ss(fff)")
             ' "HH:mm:ss(" is nine characters, so characters 9 to 11 of this text are the
             ' milliseconds. The format here and at stop must keep that layout.
             strMs1 = lblStartTime.Text.Substring(9, 3)
@@ -114,8 +117,13 @@ Public Class clock
 
         Else
             btnCount.Text = "开始"
-            Label4.Text = DateTime.Now.ToString("HH:mm:ss(fff)")
+            Dim dateCountStop As DateTime = DateTime.Now
+            Label4.Text = dateCountStop.ToString("HH:mm:ss(fff)")
             strMs2 = Label4.Text.Substring(9, 3)
+            Dim spanCount As TimeSpan = dateCountStop - dateCountStart
+            intTimeCountSs = spanCount.Seconds
+            intTimeCountMin = spanCount.Minutes
+            intTimeCountHour = Int(spanCount.TotalHours)
             intCountMs = 1000 - CInt(strMs1) + CInt(strMs2)
             strCountMs = intCountMs.ToString
             If CInt(strCountMs) >= 1000 Then

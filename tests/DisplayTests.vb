@@ -142,11 +142,12 @@ Public Class DisplayTests
             Click(f.btnTimerClock)
             Dim c As obtaLia.clock = Run(Function() obtaLia.My.MyProject.Forms.clock)
             Assert.True(WaitFor(Function() c.lblTime.Text.Contains(":")))
-            ' Started early in a second, so the stop milliseconds are past the start milliseconds.
+            ' Started early in a second, so the stop milliseconds are past the start milliseconds;
+            ' the window is kept busy meanwhile, so the timer's ticks do not come.
             WaitFor(Function() Now.Millisecond < 200, 2000)
             Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
             Click(c.btnCount)
-            Thread.Sleep(1500)
+            Run(Sub() Thread.Sleep(1500))
             Click(c.btnCount)
             sw.Stop()
             Dim shown As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(Run(Function() c.lblTimeCount.Text), "^0小时0分钟(\d+)秒钟(\d+)毫秒$")
