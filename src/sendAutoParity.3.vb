@@ -14,9 +14,11 @@ Partial Public Class sendAutoParity
             boolHexSelectFlag = False
         End If
 
+        Dim intFramesBefore As UInteger = intSendBytesFramesCount
         SendData(txtSendData1.Text)   '发送文本框数组
 
-        If (chxAutoAdd1.Checked And txtAutoAddByteNum1.Text.Length > 0 And Val(txtAutoAddByteNum1.Text) > 0) Then
+        ' Only a frame that went out is counted up: a paused, empty or failed send leaves it.
+        If (intSendBytesFramesCount > intFramesBefore And chxAutoAdd1.Checked And txtAutoAddByteNum1.Text.Length > 0 And Val(txtAutoAddByteNum1.Text) > 0) Then
             If (rabAutoAddLH.Checked = True) Then
                 strSendStringTemp = AutoAdd(txtAutoAddByteNum1.Text, txtAutoAddValue1.Text)
             Else
@@ -69,9 +71,11 @@ Partial Public Class sendAutoParity
 
         ' The current text is sent before the auto-add runs, so the incremented frame only goes
         ' out on the next send.
+        Dim intFramesBefore As UInteger = intSendBytesFramesCount
         SendData(txtSendData2.Text)   '发送文本框数组
 
-        If (chxAutoAdd2.Checked And txtAutoAddByteNum2.Text.Length > 0 And Val(txtAutoAddByteNum2.Text) > 0) Then
+        ' Only a frame that went out is counted up: a paused, empty or failed send leaves it.
+        If (intSendBytesFramesCount > intFramesBefore And chxAutoAdd2.Checked And txtAutoAddByteNum2.Text.Length > 0 And Val(txtAutoAddByteNum2.Text) > 0) Then
             If (rabAutoAddLH.Checked = True) Then
                 strSendStringTemp = AutoAdd(txtAutoAddByteNum2.Text, txtAutoAddValue2.Text)
             Else
@@ -144,9 +148,11 @@ Partial Public Class sendAutoParity
                 MessageBox.Show(ex.Message + "(先要选择要实时发送的文件数据路径，再勾选实时)", "错误提示")
             End Try
         End If
+        Dim intFramesBefore As UInteger = intSendBytesFramesCount
         SendData(txtSendData3.Text)   '发送文本框数组
 
-        If (chxAutoAdd3.Checked And txtAutoAddByteNum3.Text.Length > 0 And Val(txtAutoAddByteNum3.Text) > 0) Then
+        ' Only a frame that went out is counted up: a paused, empty or failed send leaves it.
+        If (intSendBytesFramesCount > intFramesBefore And chxAutoAdd3.Checked And txtAutoAddByteNum3.Text.Length > 0 And Val(txtAutoAddByteNum3.Text) > 0) Then
             If (rabAutoAddLH.Checked = True) Then
                 strSendStringTemp = AutoAdd(txtAutoAddByteNum3.Text, txtAutoAddValue3.Text)
             Else
@@ -263,6 +269,7 @@ Partial Public Class sendAutoParity
                 Else '发送字符串
                     Dim strTemp As String
                     strTemp = strSendString
+                    strSendStringTemp = strSendString
                     ' Text frames are encoded as GB2312 before sending, so a Chinese character
                     ' goes out as two bytes.
                     Dim arrSendByte As Byte() = Encoding.GetEncoding("GB2312").GetBytes(strSendString)
@@ -271,9 +278,7 @@ Partial Public Class sendAutoParity
                     Else
                         MySerialPorts.Write(arrSendByte, 0, arrSendByte.Length)
                     End If
-                    ' The counter adds characters, not encoded bytes, so a two-byte GB2312
-                    ' character counts once.
-                    intSendBytesCount += strTemp.Length               '累加发送的字节
+                    intSendBytesCount += arrSendByte.Length               '累加发送的字节
                     If btnPauseDisplay.Text = "暂停显示" And chxSendDisplay.Checked Then   '只有在暂停的时候才接收
 
                         txtDisplay.AppendText(strDiaplayFormatTx(strDisplayDateTimeFormat) + strTemp + " ")     '用于显示发送的数据
@@ -294,7 +299,11 @@ Partial Public Class sendAutoParity
             txtDisplay.SelectionLength = txtDisplay.TextLength - selstart
             txtDisplay.SelectionColor = Red
         Catch ex As Exception
-
+            ' A failed write, such as on a closed port, stops the timed sends and is reported.
+            chxTimerSend1.Checked = False
+            chxTimerSend2.Checked = False
+            chxTimerSend3.Checked = False
+            MessageBox.Show(ex.Message, "发送错误")
         End Try
     End Sub
 
@@ -316,7 +325,7 @@ Partial Public Class sendAutoParity
         Return AutoAddBytes(Val(byteNum), Val(value), True)
     End Function
 
-    ' The counter is 1 to 4 bytes (rdbAddCycle1–4) from byte n of the frame last sent in hex; the
+    ' The counter is 1 to 4 bytes (rdbAddCycle1–4) from byte n of the frame just sent; the
     ' step carries from its low byte to its high byte and wraps within its width. A frame that is
     ' not hex, or too short for the counter, comes back unchanged.
     Private Function AutoAddBytes(ByVal n As Integer, ByVal stepValue As Long, ByVal boolHighFirst As Boolean) As String
@@ -738,7 +747,6 @@ Partial Public Class sendAutoParity
                 strSendString = Trim(strSendString)
                 Dim strArr As String() = Split(strSendString, " ") '用空格将字符串分隔开，strArr数组
 
-                intSendBytesCount += strArr.Length
                 For i = 0 To strArr.Length - 1
                     ' The sum is kept in a UInt32, and only its low one or two bytes are emitted
                     ' below.
@@ -774,7 +782,7 @@ Partial Public Class sendAutoParity
 
         End If
         ' This swaps the two three-character groups built above, so " F3 01" becomes " 01 F3".
-        If rabtnParitySumHL.Checked = True Then
+        If rabtnParitySumHL.Checked = True And tempstring.Length > 0 Then
             tempstring = tempstring.Substring(3, 3) + tempstring.Substring(0, 3)
         End If
         Return tempstring

@@ -49,6 +49,18 @@ Public Class SerialTests
                      Assert.Empty(FarRead(far, 1, 300))
                      Click(f.btnClear2)
                      Assert.Equal("", Run(Function() f.txtSendData2.Text))
+
+                     ' A text send on the closed port is reported, and the frame is not counted up.
+                     Click(f.btnOpenSerialPort)
+                     Run(Sub()
+                             f.chxHexSend1.Checked = False
+                             f.txtSendData1.Text = "hi"
+                             f.chxAutoAdd1.Checked = True
+                             f.txtAutoAddByteNum1.Text = "1"
+                         End Sub)
+                     Post(Sub() f.btnSendData1.PerformClick())
+                     Assert.NotNull(CloseMessageBoxes())
+                     Assert.Equal("hi", Run(Function() f.txtSendData1.Text))
                  End Sub)
     End Sub
 
