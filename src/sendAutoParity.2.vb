@@ -33,7 +33,7 @@ Partial Public Class sendAutoParity
         Try
             CommPortStup()
         Catch ex As Exception
-            '没有串口，或保存的COM序号超出列表时，提示后继续，网络部分照常可用
+            '保存的设置读不出来时，提示后继续，网络部分照常可用
             MessageBox.Show(ex.Message, "串口设置")
         End Try
         chxCloseDate_CheckedChanged(Nothing, Nothing)
@@ -174,7 +174,7 @@ Partial Public Class sendAutoParity
 
                                     txtDisplay.SelectionBackColor = Color.YellowGreen
 
-                                    intAutoFind = intAutoFind + txtFilter.Text.Length
+                                    intAutoFind = intAutoFind + txtFilter.Text.Length - 1
                                 Else
                                     ' With no further match, moving the position to the end ends
                                     ' the loop and leaves the search parked there for the next
@@ -648,12 +648,15 @@ Partial Public Class sendAutoParity
             cbxComName.Items.Add(portnames(i))  '增加到下拉列表中
 
         Next
-        ' The saved index must fit the list just built. An index past the last port, or any index
-        ' when no port is found, throws ArgumentOutOfRangeException.
-        cbxComName.SelectedIndex = GetSetting("SerialPort1", "MySerialStartup", "cbxComName", 0)
+        ' A saved index past the last port, as after a port was removed, is not taken.
+        Dim intComIndex As Integer = GetSetting("SerialPort1", "MySerialStartup", "cbxComName", 0)
+        If intComIndex < cbxComName.Items.Count Then
+            cbxComName.SelectedIndex = intComIndex
+        End If
 
-        ' A saved -1 means nothing was selected, so fall back to the first port.
-        If cbxComName.SelectedIndex = -1 Then
+        ' A saved -1, or one not taken, means nothing is selected, so fall back to the first port
+        ' if there is one.
+        If cbxComName.SelectedIndex = -1 And cbxComName.Items.Count > 0 Then
             cbxComName.SelectedIndex = 0
         End If
 
@@ -686,7 +689,9 @@ Partial Public Class sendAutoParity
 
         lblComStatus.ForeColor = Color.Black
 
-        SerialPortSetup()
+        If cbxComName.SelectedIndex >= 0 Then
+            SerialPortSetup()
+        End If
         '串口--------------------------------------------------------------------
 
 

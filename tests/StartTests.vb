@@ -29,12 +29,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub SavedComIndexPastTheListIsReportedAndTheWindowOpens()
+    Public Sub SavedComIndexPastTheListFallsBackToTheFirstPort()
         SaveSetting("SerialPort1", "MySerialStartup", "cbxComName", "99")
+        SaveSetting("SerialPort1", "MySerialStartup", "cbxBoudRate", "13")
         Post(Sub() obtaLia.My.MyProject.Forms.sendAutoParity.Show())
-        Assert.NotNull(CloseMessageBoxes())
-        Assert.True(WaitFor(Function() Main.Visible))
-        Assert.Equal("127.0.0.1", Run(Function() Main.cbxServerIp.Text))
-        CloseMain()
+        Try
+            Assert.Null(CloseMessageBoxes(1500))
+            Assert.True(WaitFor(Function() Main.Visible))
+            Assert.Equal(0, Run(Function() Main.cbxComName.SelectedIndex))
+            Assert.Equal("115200", Run(Function() Main.cbxBoudRate.Text))
+        Finally
+            CloseMain()
+        End Try
     End Sub
 End Class
