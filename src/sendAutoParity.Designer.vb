@@ -65,7 +65,7 @@ Partial Class sendAutoParity
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.txtDisplay = New System.Windows.Forms.RichTextBox()
-        Me.s = New System.Windows.Forms.GroupBox()
+        Me.GroupBoxReceiveControl = New System.Windows.Forms.GroupBox()
         Me.cbxDisplayOption = New System.Windows.Forms.ComboBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label32 = New System.Windows.Forms.Label()
@@ -176,7 +176,7 @@ Partial Class sendAutoParity
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
-        Me.s.SuspendLayout()
+        Me.GroupBoxReceiveControl.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox5.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
@@ -860,35 +860,35 @@ Partial Class sendAutoParity
         Me.txtDisplay.TabIndex = 76
         Me.txtDisplay.Text = ""
         '
-        's
+        'GroupBoxReceiveControl
         '
-        Me.s.Controls.Add(Me.cbxDisplayOption)
-        Me.s.Controls.Add(Me.Label6)
-        Me.s.Controls.Add(Me.Label32)
-        Me.s.Controls.Add(Me.Label9)
-        Me.s.Controls.Add(Me.Button9)
-        Me.s.Controls.Add(Me.lblSendFrames)
-        Me.s.Controls.Add(Me.btnChangeSavePath)
-        Me.s.Controls.Add(Me.lblSendBytes)
-        Me.s.Controls.Add(Me.txtDisplaySavePath)
-        Me.s.Controls.Add(Me.chxSyncHighLight)
-        Me.s.Controls.Add(Me.btnFind)
-        Me.s.Controls.Add(Me.chxAutoClear)
-        Me.s.Controls.Add(Me.Label17)
-        Me.s.Controls.Add(Me.txtFilter)
-        Me.s.Controls.Add(Me.lblBytesCount)
-        Me.s.Controls.Add(Me.Label18)
-        Me.s.Controls.Add(Me.btnSave)
-        Me.s.Controls.Add(Me.btnPauseDisplay)
-        Me.s.Controls.Add(Me.btnClearData)
-        Me.s.Controls.Add(Me.Label19)
-        Me.s.Controls.Add(Me.lblFrameCount)
-        Me.s.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.s.Location = New System.Drawing.Point(3, 3)
-        Me.s.Name = "s"
-        Me.s.Size = New System.Drawing.Size(137, 376)
-        Me.s.TabIndex = 75
-        Me.s.TabStop = False
+        Me.GroupBoxReceiveControl.Controls.Add(Me.cbxDisplayOption)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Label6)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Label32)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Label9)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Button9)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.lblSendFrames)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.btnChangeSavePath)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.lblSendBytes)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.txtDisplaySavePath)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.chxSyncHighLight)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.btnFind)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.chxAutoClear)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Label17)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.txtFilter)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.lblBytesCount)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Label18)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.btnSave)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.btnPauseDisplay)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.btnClearData)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.Label19)
+        Me.GroupBoxReceiveControl.Controls.Add(Me.lblFrameCount)
+        Me.GroupBoxReceiveControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupBoxReceiveControl.Location = New System.Drawing.Point(3, 3)
+        Me.GroupBoxReceiveControl.Name = "GroupBoxReceiveControl"
+        Me.GroupBoxReceiveControl.Size = New System.Drawing.Size(137, 376)
+        Me.GroupBoxReceiveControl.TabIndex = 75
+        Me.GroupBoxReceiveControl.TabStop = False
         '
         'cbxDisplayOption
         '
@@ -2000,7 +2000,7 @@ Partial Class sendAutoParity
         'TabPage3
         '
         Me.TabPage3.BackColor = System.Drawing.Color.MediumSeaGreen
-        Me.TabPage3.Controls.Add(Me.s)
+        Me.TabPage3.Controls.Add(Me.GroupBoxReceiveControl)
         Me.TabPage3.Location = New System.Drawing.Point(4, 22)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
@@ -2199,8 +2199,8 @@ Partial Class sendAutoParity
         Me.GroupBox2.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
-        Me.s.ResumeLayout(False)
-        Me.s.PerformLayout()
+        Me.GroupBoxReceiveControl.ResumeLayout(False)
+        Me.GroupBoxReceiveControl.PerformLayout()
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox4.PerformLayout()
         Me.GroupBox5.ResumeLayout(False)

@@ -404,15 +404,15 @@ Partial Public Class sendAutoParity
                 ssocketTcp = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
                 ssocketTcp.Bind(ep)
                 ssocketTcp.Listen(10)
-                _secondaryThread = New Threading.Thread(AddressOf TcpAccept)
-                _secondaryThread.IsBackground = True
-                _secondaryThread.Start()
+                tcpAcceptThread = New Threading.Thread(AddressOf TcpAccept)
+                tcpAcceptThread.IsBackground = True
+                tcpAcceptThread.Start()
             Else
                 ssocket = New Socket(AddressFamily.InterNetwork, SocketType.Dgram, ProtocolType.Udp)
                 ssocket.Bind(ep)
-                _mainThread = New Threading.Thread(AddressOf UdpReceive)
-                _mainThread.IsBackground = True
-                _mainThread.Start()
+                udpReceiveThread = New Threading.Thread(AddressOf UdpReceive)
+                udpReceiveThread.IsBackground = True
+                udpReceiveThread.Start()
             End If
         Catch ex As Exception
             ServerStop()

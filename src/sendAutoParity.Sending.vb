@@ -608,12 +608,12 @@ Partial Public Class sendAutoParity
             If boolHexSelectFlag = True Then  '是十六进制
                 Dim crc8 As New myCrc8
                 Dim sendArr As Byte() = stringToHexStrArr(str)
-                Dim CrcArray As Byte = crc8.CRC8(sendArr)
+                Dim CrcValue As Byte = crc8.CRC8(sendArr)
 
                 Dim retStr As String
 
                 ' Hex gives no leading zero, so 5 is padded to " 05".
-                retStr = Hex(CrcArray).ToString
+                retStr = Hex(CrcValue).ToString
 
                 If retStr.Length = 1 Then
                     retStr = "0" + retStr
@@ -675,10 +675,10 @@ Partial Public Class sendAutoParity
 
                 Dim crc32 As New myCrc32
                 Dim sendArr As Byte() = stringToHexStrArr(str)
-                Dim CrcArray As Int64 = crc32.crc32byt(sendArr)
+                Dim CrcValue As Int64 = crc32.crc32byt(sendArr)
                 Dim retStr As String
                 Dim i As Integer
-                retStr = Hex(CrcArray).ToString
+                retStr = Hex(CrcValue).ToString
                 ' Adds 8 minus length zeros, so "1A2B3" becomes "0001A2B3".
                 For i = 0 To 7 - retStr.Length
                     retStr = "0" + retStr

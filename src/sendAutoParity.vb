@@ -64,7 +64,7 @@ Partial Public Class sendAutoParity
     Friend WithEvents rabtnParityLowByte As System.Windows.Forms.RadioButton
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents txtDisplay As System.Windows.Forms.RichTextBox
-    Friend WithEvents s As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxReceiveControl As System.Windows.Forms.GroupBox
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents btnChangeSavePath As System.Windows.Forms.Button
     Friend WithEvents txtDisplaySavePath As System.Windows.Forms.TextBox
@@ -335,8 +335,8 @@ Partial Public Class sendAutoParity
     ''' Thread fields hold Nothing until a thread is created. A Thread cannot be started a second
     ''' time once it has run, so every restart needs a new Thread object.
     ''' </summary>
-    Private _mainThread As Thread
-    Private _secondaryThread As Thread
+    Private udpReceiveThread As Thread
+    Private tcpAcceptThread As Thread
     ''' <summary>
     ''' Each Socket holds its own OS handle. Closing one socket never closes another, so each socket
     ''' field must be closed separately.
@@ -397,6 +397,5 @@ Partial Public Class sendAutoParity
     Private strFindTextTemp2 As String
 
     Private intBackColorLoopCount As Integer
-    Private _scratchCounter As Integer
 
 End Class
