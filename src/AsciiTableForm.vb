@@ -13,7 +13,7 @@ Public Class AsciiTableForm
             ' Padding fixes the widths at two hex, three octal and eight binary digits, so 10
             ' shows as 0A, 012, 00001010. Chr gives unprintable characters below 32, which are
             ' renamed below.
-            DataGridView1.Rows.Add(X, Chr(X), Hex(X).ToString.PadLeft(2, "0"c), Oct(X).ToString.PadLeft(3, "0"c), Convert.ToString(X, 2).ToString.PadLeft(8, "0"c))
+            DataGridView1.Rows.Add(X, Chr(X), Hex(X).PadLeft(2, "0"c), Oct(X).PadLeft(3, "0"c), Convert.ToString(X, 2).PadLeft(8, "0"c))
         Next
 
         '控制字符  

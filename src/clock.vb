@@ -126,8 +126,8 @@ Public Class clock
             intTimeCountHour = Int(spanCount.TotalHours)
             intCountMs = 1000 - CInt(strMs1) + CInt(strMs2)
             strCountMs = intCountMs.ToString
-            If CInt(strCountMs) >= 1000 Then
-                intCountMs = CInt(strCountMs) - 1000
+            If intCountMs >= 1000 Then
+                intCountMs = intCountMs - 1000
                 strCountMs = intCountMs.ToString
                 If intTimeCountSs > 59 Then
                     intTimeCountSs = 0

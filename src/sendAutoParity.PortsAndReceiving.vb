@@ -212,7 +212,7 @@ Partial Public Class sendAutoParity
                 ' GetLineFromCharIndex gives the 0-based line of the last character, so the box is
                 ' cleared once it reaches 101 lines. Clearing is skipped while paused so frozen
                 ' text stays readable.
-                Dim countLine As Integer = txtDisplay.GetLineFromCharIndex(txtDisplay.Text.Length - 0)
+                Dim countLine As Integer = txtDisplay.GetLineFromCharIndex(txtDisplay.Text.Length)
                 If countLine >= 100 And btnPauseDisplay.Text = "暂停显示" Then
                     intFindNext = 0
                     ' Both search positions must return to 0 with the clear, or the next highlight
@@ -712,7 +712,7 @@ Partial Public Class sendAutoParity
             .StopBits = CInt(cbxStopBits.Items(cbxStopBits.SelectedIndex).ToString)       '停止位
             ' Parity is taken from the list position, not the item text, so the list order must
             ' follow the Parity enum: None, Odd, Even, Mark, Space.
-            .Parity = CInt(cbxParityBits.SelectedIndex.ToString)
+            .Parity = cbxParityBits.SelectedIndex
 
         End With
     End Sub

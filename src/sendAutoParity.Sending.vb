@@ -267,8 +267,6 @@ Partial Public Class sendAutoParity
                     End If
 
                 Else '发送字符串
-                    Dim strTemp As String
-                    strTemp = strSendString
                     strSendStringTemp = strSendString
                     ' Text frames are encoded as GB2312 before sending, so a Chinese character
                     ' goes out as two bytes.
@@ -281,9 +279,9 @@ Partial Public Class sendAutoParity
                     intSendBytesCount += arrSendByte.Length               '累加发送的字节
                     If btnPauseDisplay.Text = "暂停显示" And chxSendDisplay.Checked Then   '只有在暂停的时候才接收
 
-                        txtDisplay.AppendText(strDiaplayFormatTx(strDisplayDateTimeFormat) + strTemp + " ")     '用于显示发送的数据
+                        txtDisplay.AppendText(strDiaplayFormatTx(strDisplayDateTimeFormat) + strSendString + " ")     '用于显示发送的数据
                         If btnSave.Text = "停止保存" Then   '保存数据
-                            SaveDisplayDatas(strDiaplayFormatTx(strDisplayDateTimeFormat) + strTemp + " ")
+                            SaveDisplayDatas(strDiaplayFormatTx(strDisplayDateTimeFormat) + strSendString + " ")
 
                         End If
 
@@ -363,9 +361,9 @@ Partial Public Class sendAutoParity
     End Function
 
     Private Sub txtTimerSend1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTimerSend1.KeyPress
-        ' Only digits and backspace (ChrW(8)) are accepted from the keyboard, so the interval text
+        ' Only digits and backspace are accepted from the keyboard, so the interval text
         ' parses as a whole number.
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -385,7 +383,7 @@ Partial Public Class sendAutoParity
     End Sub
 
     Private Sub txtTimerSend2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTimerSend2.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -402,7 +400,7 @@ Partial Public Class sendAutoParity
     End Sub
 
     Private Sub txtTimerSend3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTimerSend3.KeyPress
-        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ChrW(8) Then
+        If Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -613,7 +611,7 @@ Partial Public Class sendAutoParity
                 Dim retStr As String
 
                 ' Hex gives no leading zero, so 5 is padded to " 05".
-                retStr = Hex(CrcValue).ToString
+                retStr = Hex(CrcValue)
 
                 If retStr.Length = 1 Then
                     retStr = "0" + retStr
@@ -641,8 +639,8 @@ Partial Public Class sendAutoParity
 
                 ' Default order is CrcArray(1) then CrcArray(0). For {12, 34} it gives " 34 12",
                 ' low-byte mode gives " 34", and HL mode gives " 12 34".
-                retStr1 = Hex(CrcArray(1)).ToString   '高位在前，单片机刚好反过来
-                retStr0 = Hex(CrcArray(0)).ToString
+                retStr1 = Hex(CrcArray(1))   '高位在前，单片机刚好反过来
+                retStr0 = Hex(CrcArray(0))
                 If retStr1.Length = 1 Then
                     retStr1 = "0" + retStr1
                 End If
@@ -678,7 +676,7 @@ Partial Public Class sendAutoParity
                 Dim CrcValue As Int64 = crc32.crc32byt(sendArr)
                 Dim retStr As String
                 Dim i As Integer
-                retStr = Hex(CrcValue).ToString
+                retStr = Hex(CrcValue)
                 ' Adds 8 minus length zeros, so "1A2B3" becomes "0001A2B3".
                 For i = 0 To 7 - retStr.Length
                     retStr = "0" + retStr
@@ -719,12 +717,10 @@ Partial Public Class sendAutoParity
         Next
         strSendString = Trim(strSendString)
         Dim strArr As String() = Split(strSendString, " ") '用空格将字符串分隔开，strArr数组
-        Dim uintTemp As UInt32
-        uintTemp = strArr.Length
-        Dim strArr1(uintTemp - 1) As Byte
+        Dim strArr1(strArr.Length - 1) As Byte
 
 
-        For i = 0 To uintTemp - 1
+        For i = 0 To strArr.Length - 1
             ' CByte throws on a non-hex token or a value above FF. The caller's catch shows the
             ' message.
             strArr1(i) = CByte("&H" + strArr(i))
