@@ -9,10 +9,6 @@ Partial Public Class sendAutoParity
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' These are designer controls declared Friend WithEvents. Assigning a new control to one of
-    ''' these fields unhooks its Handles methods from the old control and hooks them to the new one.
-    ''' </summary>
     Friend WithEvents cbxComName As System.Windows.Forms.ComboBox
     Friend WithEvents cbxBoudRate As System.Windows.Forms.ComboBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -111,12 +107,6 @@ Partial Public Class sendAutoParity
     Friend WithEvents txtAutoAddValue3 As System.Windows.Forms.TextBox
     Friend WithEvents chxAutoAdd3 As System.Windows.Forms.CheckBox
     Friend WithEvents rabtnParitySumHL As System.Windows.Forms.RadioButton
-    ''' <summary>
-    ''' A Forms.Timer ticks on the UI thread, so its handler may update controls directly, but a
-    ''' slow handler freezes the window. Setting Interval below 1 throws
-    ''' ArgumentOutOfRangeException, so any interval the user types needs a lower bound before it is
-    ''' assigned.
-    ''' </summary>
     Friend WithEvents timerClock As System.Windows.Forms.Timer
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents timerUpdate As System.Windows.Forms.Timer
@@ -190,71 +180,30 @@ Partial Public Class sendAutoParity
     Private strFileName1 As String
     Private strFileName3 As String
 
-    ''' <summary>
-    ''' These are Forms timers like timerClock: they tick on the UI thread, and an Interval below 1
-    ''' throws.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents Timer3 As System.Windows.Forms.Timer       '自动清除数据区数据
 
 
-    ''' <summary>
-    ''' Each delegate field stays Nothing until assigned. Invoking one that is still Nothing throws
-    ''' NullReferenceException.
-    ''' </summary>
     Private MyReceiveDelegate As MyDelegate '定义线程号变量
     Private udpTcpDelegate As MyDelegate    'udp和tcp线程中更新ui
     Private updateDelegate As MyDelegate    'update the time of the datetime
-    ''' <summary>
-    ''' ULong byte counters hold up to 18446744073709551615. One more increment past that throws
-    ''' OverflowException under VB overflow checking.
-    ''' </summary>
     Private intReceiveBytesCount As ULong   '接收字节数
     Private intSendBytesCount As ULong      '发送字节数   
-    ''' <summary>
-    ''' UInteger frame counters stop at 4294967295. With VB overflow checking on, the next increment
-    ''' throws OverflowException instead of wrapping. At one frame per millisecond that limit is
-    ''' reached after about 49.7 days (4294967296 / 86400000).
-    ''' </summary>
     Private intReceiveFramesCount As UInteger '接收帧数
     Private intSendBytesFramesCount As UInteger '发送帧数
-    ''' <summary>
-    ''' Boolean fields start as False until set.
-    ''' </summary>
     Private boolAutoClearFlag As Boolean         '自动清除 true--clear
     Private boolHexSelectFlag As Boolean         'hex选项 true--hex
     Private boolFilterFlag As Boolean           'filter key
-    ''' <summary>
-    ''' This field is Public, unlike most fields here, so code outside this form can change it. It
-    ''' is 0 until assigned.
-    ''' </summary>
     Public intSerialReceiveDelayMs As Integer  '用于改变接收延时时间
-    ''' <summary>
-    ''' String fields start as Nothing. The &amp; operator treats Nothing as empty, but calling
-    ''' .Length or .Substring on one throws NullReferenceException until it has been assigned.
-    ''' </summary>
     Private strReceiveHex As String         '浑然接收数据
     Private strReceiveAscii As String       '浑然接收数据
     Private strReceiveSwitchTemp1 As String      '转换前
     Private strReceiveSwitchTemp2 As String      '转换后
-    ''' <summary>
-    ''' This is a separate receive byte counter from intReceiveBytesCount. Changing one leaves the
-    ''' other as it was, so a reset has to clear each counter on its own.
-    ''' </summary>
     Private uintReceiveBytesCount As UInt64     '收到字节数
-    ''' <summary>
-    ''' This is a separate frame counter from intReceiveFramesCount, and it is 64-bit where that one
-    ''' is 32-bit. The two can hold different values.
-    ''' </summary>
     Private uintReceiveFramesCount As UInt64     '收到帧数
     Private intReceiveBytesNum As Integer        '收到一行的字节数
     Private boolHexReceiveFlag As Boolean        'rdb接收is hex十六进制
-    ''' <summary>
-    ''' This field is unsigned, so subtracting a larger length from a smaller one (for example 5 -
-    ''' 8) throws OverflowException instead of giving a negative value. Compare the two lengths
-    ''' before subtracting.
-    ''' </summary>
     Private intLengthAllDisplayData As UInteger  '显示在txtDisplay的文字长度
     Private intLenAutoParity1 As Integer '左边CR字节数
     Private intLenAutoParity2 As Integer '中间CR字节数
@@ -275,9 +224,6 @@ Partial Public Class sendAutoParity
     Private intStartByte3 As Integer     '第三个校验位累加的起始位
     Private strAddAllBytes As String     '所有累加之和输出16进制data
     Private intAddBytesNumIs As Integer   '累加之和数据的长度
-    ''' <summary>
-    ''' This starts as False until set.
-    ''' </summary>
     Private boolFirstLoad As Boolean   '加载启动
     Private boolAutoReplyDone As Boolean   '自动回复的true
 
@@ -331,22 +277,11 @@ Partial Public Class sendAutoParity
     Private strLinkKeyWord10 As String        '其它10链接
     Private strOhterDefault10 As String       '其它10默认值
 
-    ''' <summary>
-    ''' Thread fields hold Nothing until a thread is created. A Thread cannot be started a second
-    ''' time once it has run, so every restart needs a new Thread object.
-    ''' </summary>
     Private udpReceiveThread As Thread
     Private tcpAcceptThread As Thread
-    ''' <summary>
-    ''' Each Socket holds its own OS handle. Closing one socket never closes another, so each socket
-    ''' field must be closed separately.
-    ''' </summary>
     Private ssocket As Socket
     Private thsocket As Thread
     Private ssocketDelegate As MyDelegate
-    ''' <summary>
-    ''' Port is kept as a String here, so it must be parsed before it can be used as a number.
-    ''' </summary>
     Private udpClientIp As String
     Private udpClientPort As String
     Private udpIpportFilter As String
@@ -354,17 +289,10 @@ Partial Public Class sendAutoParity
     Private boolUdpConnectSuccess As Boolean
     Private boolTcpConnectBreak As Boolean
 
-    ''' <summary>
-    ''' This socket is independent of ssocket; closing either leaves the other open.
-    ''' </summary>
     Private ssocketTcp As Socket
     Private sSocketNew As Socket
 
     Private udpSendFlag As Boolean
-    ''' <summary>
-    ''' This array is Nothing until it is first assigned. Reading .Length or indexing it before then
-    ''' throws NullReferenceException.
-    ''' </summary>
     Private udpSendBytes As Byte()
 
     Private strASCII As String
@@ -380,14 +308,7 @@ Partial Public Class sendAutoParity
     Private strDplay1 As String
     Private strDplay2 As String
 
-    ''' <summary>
-    ''' Integer fields start at 0 until set.
-    ''' </summary>
     Private intCbxOption As Integer
-    ''' <summary>
-    ''' This field is Public while intCbxOption is Private, so only this one can be set from outside
-    ''' the form.
-    ''' </summary>
     Public intCbxOption2 As Integer
 
     Private intAutoFind As Integer
