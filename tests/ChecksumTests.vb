@@ -1,4 +1,4 @@
-''' <summary>[checksum] The checksum buttons, the checksum-type window, and counting up after each
+''' <summary>The checksum buttons, the checksum-type window, and counting up after each
 ''' send.</summary>
 Public Class ChecksumTests
     Private Shared Function Append(ByVal f As obtaLia.sendAutoParity, ByVal order As RadioButton, ByVal kind As String) As String

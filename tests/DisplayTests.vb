@@ -1,4 +1,4 @@
-''' <summary>[display] Pause, clear, filter, find, save, compare display, auto reply, receive delay,
+''' <summary>Pause, clear, filter, find, save, compare display, auto reply, receive delay,
 ''' and the tool windows.</summary>
 Public Class DisplayTests
     Private Shared Sub Prepare(ByVal f As obtaLia.sendAutoParity)

@@ -1,7 +1,7 @@
 Imports System.Net
 Imports System.Net.Sockets
 
-''' <summary>[network] The TCP/UDP server tab, over loopback only.</summary>
+''' <summary>The TCP/UDP server tab, over loopback only.</summary>
 Public Class NetworkTests
     Private Shared Function FreePort() As Integer
         Dim l As New TcpListener(IPAddress.Loopback, 0)

@@ -1,4 +1,4 @@
-''' <summary>[serial] Open and close the port, receive and show data, send from the areas, timed
+''' <summary>Open and close the port, receive and show data, send from the areas, timed
 ''' sends, pause sending, clear the send boxes.</summary>
 Public Class SerialTests
     <Fact>

@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>[build] The start job: the main window opens as the program makes it, restores its
+''' <summary>Start: the main window opens as the program makes it, restores its
 ''' settings from the store and saves them when it closes.</summary>
 Public Class StartTests
     <Fact>
